@@ -1,0 +1,246 @@
+Imports PassNGuard.Library
+
+Public Class frmBackup
+
+    Private Sub ChangeFormThemeToolStripMenuItem_Click(e As Object, m As EventArgs)
+
+    End Sub
+
+    Public Event WindowStateChange(State As FormWindowState)
+
+    ''' <summary>
+    ''' Corners get images, edges the border colour and caption parts the caption colour, all in one
+    ''' layout pass.
+    ''' </summary>
+    Public Sub RenewSkin()
+        Me.SuspendLayout()
+
+
+        BorderTL.Image = My.Resources.durarara_48360_alpha
+        BorderTR.Image = My.Resources.durarara_48361_alpha
+        BorderBR.Image = My.Resources.durarara_48362_alpha
+        BorderBL.Image = My.Resources.durarara_48363_alpha
+
+        BorderTM.BackColor = My.Resources.vld_color
+        BorderLM.BackColor = My.Resources.vld_color
+        BorderRM.BackColor = My.Resources.vld_color
+        BorderBM.BackColor = My.Resources.vld_color
+
+        CaptionL.BackColor = My.Resources.private_color
+        CaptionM.BackColor = My.Resources.private_color
+        CaptionR.BackColor = My.Resources.private_color
+
+        Me.ResumeLayout()
+    End Sub
+
+    Public Property CAN_RESIZE As Boolean = True
+    Public Property CAN_MOVE As Boolean = True
+    Public Property TITLE_VISIBLE As Boolean = True
+    Public Property TITLE_ICON As Image
+    Public Property TITLE_TEXT As String
+    Public Property SHOWCLOSEBOX As Boolean = True
+    Public Property SHOWMAXBOX As Boolean = True
+    Public Property SHOWMINBOX As Boolean = True
+    Public Property SHOWDEFAULTLOCATIONBOX As Boolean = True
+
+    ''' <summary>
+    ''' Dragging starts only on a single left click whose X, relative to the clicked control, lies
+    ''' strictly between 5% and 95% of the form width. At 668 px wide that is 33.4 to 634.6.
+    ''' </summary>
+    Private Sub frmBackup_MouseDown(e As Object, m As MouseEventArgs) Handles Me.MouseDown, CaptionM.MouseDown, CaptionL.MouseDown, CaptionR.MouseDown
+        If Me.CAN_MOVE AndAlso m.Clicks = 1 AndAlso m.Button = MouseButtons.Left Then
+            If Width * 0.95 > m.X AndAlso Width * 0.05 < m.X Then
+                Controls.Contains(CType(e, Control))
+                ' Mouse capture is released first so that Windows can take over the drag started
+                ' by the message below.
+                Capture = False
+                ' &HA1 is WM_NCLBUTTONDOWN and 2 is HTCAPTION, so Windows moves the form as if its
+                ' title bar were dragged.
+                WndProb.SendMessage(Handle, &HA1, 2, 0)
+            End If
+        End If
+    End Sub
+
+    Private Sub frmBackup_MouseDoubleClick(e As Object, m As MouseEventArgs)
+
+    End Sub
+    Private Sub btnClose_Click(e As Object, m As EventArgs) Handles btnClose.Click
+        Close()
+    End Sub
+    Private Sub btnMinimize_Click(e As Object, m As EventArgs) Handles btnMinimize.Click
+        WindowState = FormWindowState.Minimized
+    End Sub
+    Private Sub btnMaximize_Click(e As Object, m As EventArgs) Handles btnMaximize.Click
+        ' The toggle reads WindowStateShown rather than the live WindowState, so that field must
+        ' match what is on screen.
+        WindowState = If(WindowStateShown = FormWindowState.Normal, FormWindowState.Maximized, FormWindowState.Normal)
+    End Sub
+
+    Private Sub btnDefaultLocation_Click(e As Object, m As EventArgs) Handles btnDefaultLocation.Click
+        ' If the main form is smaller than MinimumSize, 668 x 388, the size is clamped to that
+        ' minimum.
+        Me.Size = frmMain.Size
+        Me.Location = frmMain.Location
+
+    End Sub
+
+    Private Sub frmBackup_MouseMove(e As Object, m As MouseEventArgs) Handles Me.MouseMove
+        If Not IsResizeEnd AndAlso Me.CAN_RESIZE AndAlso Me.CanResize Then
+
+            If SideVal IsNot Nothing OrElse (e IsNot Nothing AndAlso (e Is CaptionM OrElse e Is CaptionL OrElse e Is CaptionR OrElse e Is lblTitle OrElse e Is imgTitleIcon)) Then
+                WndProb.ReleaseCapture()
+                ' 161 is the same message as &HA1, with SideCode as the hit-test value. SideVal is
+                ' cleared afterwards so it is sent only once.
+                WndProb.SendMessage(SideVal, 161, SideCode, 0)
+                SideVal = Nothing
+            ElseIf m.Button = MouseButtons.None Then
+                Dim val As IntPtr = CalculateCorner(m.Location)
+                Dim cur As Cursor = CalculateCursor(val)
+                ' The cursor is assigned only when it differs, so repeated moves do not reset it.
+                If Cursor.Current IsNot cur Then _
+            Cursor.Current = CalculateCursor(val)
+            End If
+        Else
+            If SideVal IsNot Nothing Then
+                WndProb.ReleaseCapture()
+                WndProb.SendMessage(SideVal, 161, SideCode, 0)
+                SideVal = Nothing
+            ElseIf m.Button = MouseButtons.None Then
+                Dim val As IntPtr = CalculateCorner(m.Location)
+                Dim cur As Cursor = CalculateCursor(val)
+                If Cursor.Current IsNot cur Then _
+                       Cursor.Current = CalculateCursor(val)
+            End If
+        End If
+    End Sub
+    Private Sub frmBackup_MouseUp(e As Object, m As MouseEventArgs) Handles Me.MouseUp
+        If SideVal IsNot Nothing Then
+            WndProb.ReleaseCapture()
+            WndProb.SendMessage(SideVal, 161, SideCode, 0)
+            SideVal = Nothing
+        End If
+
+    End Sub
+
+    Protected Overrides Sub OnResizeEnd(e As EventArgs)
+        MyBase.OnResizeEnd(e)
+        OnFormResizeEnd()
+    End Sub
+
+    Dim isFirst As Boolean = True
+    Dim SettingsKey As String
+    Dim NormalSize As Size
+    Dim WindowStateShown As FormWindowState
+    Public IsFadeAnimationRunning As Boolean
+
+    Protected Overrides Sub OnShown(e As EventArgs)
+        MyBase.OnShown(e)
+
+        ' Polls every 250 ms on the UI thread. OnFormShown runs only once IsLoaded is true and
+        ' HasNotChanged is false.
+        Do While Not IsLoaded OrElse HasNotChanged
+            System.Threading.Thread.Sleep(250)
+        Loop
+
+        OnFormShown()
+
+
+    End Sub
+
+
+    Protected Overrides Sub OnClientSizeChanged(e As EventArgs)
+        MyBase.OnClientSizeChanged(e)
+
+        OnFormClsize()
+    End Sub
+
+    Protected Overrides Sub OnActivated(e As EventArgs)
+        MyBase.OnActivated(e)
+        Activity(True)
+
+    End Sub
+
+    Protected Overrides Sub OnDeactivate(e As EventArgs)
+        MyBase.OnDeactivate(e)
+        Activity(False)
+    End Sub
+
+
+    Public IsOnClosingFired As Boolean
+    Dim IsOnFormClosedFired As Boolean
+
+
+    ''' <summary>
+    ''' MyBase.OnLoad is not called, so handlers of the Load event are never raised.
+    ''' </summary>
+    Protected Overrides Sub OnLoad(e As EventArgs)
+    End Sub
+
+    Protected Overrides Sub OnFormClosing(e As FormClosingEventArgs)
+        MyBase.OnFormClosing(e)
+        IsOnClosingFired = True
+
+
+    End Sub
+
+    Protected Overrides Sub OnFormClosed(e As FormClosedEventArgs)
+        MyBase.OnFormClosed(e)
+
+    End Sub
+
+    Protected Overrides Sub OnPaint(e As PaintEventArgs)
+        MyBase.OnPaint(e)
+
+
+    End Sub
+
+    ''' <summary>
+    ''' MyBase.OnVisibleChanged is not called, so VisibleChanged handlers are never raised.
+    ''' </summary>
+    Protected Overrides Sub OnVisibleChanged(e As EventArgs)
+
+
+    End Sub
+
+    Dim IsResizeEnd As Boolean
+
+    Private Sub ContextMenuStrip1_ItemClicked(e As Object, m As ToolStripItemClickedEventArgs)
+
+
+
+
+    End Sub
+
+
+    Private Sub ContextMenuStrip1_Closing(e As Object, m As ComponentModel.CancelEventArgs)
+
+        ' The cast assumes this handler is attached only to a drop-down's Closing event. Clicking
+        ' an item keeps the menu open; any other close reason still closes it.
+        If CType(m, ToolStripDropDownClosingEventArgs).CloseReason = ToolStripDropDownCloseReason.ItemClicked Then
+
+            m.Cancel = True
+
+        End If
+
+    End Sub
+
+
+    Private Sub ActivateAlwaysOnTopLogic(e As Boolean)
+
+    End Sub
+
+    Private Sub OnFormClsize()
+
+    End Sub
+
+    Private Sub OnFormShown()
+
+
+    End Sub
+
+    Private Sub OnFormResizeEnd()
+
+
+    End Sub
+
+End Class
