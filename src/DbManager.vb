@@ -86,7 +86,7 @@ Public Class DbManager
   End Function
 
   Private Shared Function GetDbVerObj() As IDbVersion
-    Return Nothing
+    Return New DbVersionCurrent()
   End Function
 
   ' Classic database v1.0 version control wrapper
@@ -148,6 +148,8 @@ Public Class DbManager
 
       ' Security
       SQLite.Insert(DbSchema.SECTION_SECURITY, DbSchema.FIELD_SECURITY_SEC_PASS, String.Empty) ' Default setting
+      Dim dbCrypto As New Rijndael256(MainApp.RT_PRI_ENC_ARRAY)
+      SQLite.Insert(DbSchema.SECTION_SECURITY, DbSchema.FIELD_SECURITY_MP_CRC, dbCrypto.Encrypt(dbCrypto.MpCrc)) ' Master passphrase check
       ' The sort order always starts as Ascending, whatever VersionInfo holds; only the order
       ' index comes from the user's settings.
       SQLite.Insert(DbSchema.SECTION_SECURITY, DbSchema.FIELD_SECURITY_RECORDS_SORT_ORDER, SortOrder.Ascending) ' Default setting
@@ -222,12 +224,12 @@ Public Class DbManager
           DbManager.RecordsList.Add(newRecObj.RecordIdx, newRecObj)
 
           ' Logger message: DB record read
-          LogManager.WriteEntry(LogManager.LogType.DB, LogManager.SourceID.DB, "DB record number " & newRecObj.RecordIdx & " was read from storage")
+          LogManager.Write(LogManager.LogType.DB, LogManager.SourceID.DB, "DB record number " & newRecObj.RecordIdx & " was read from storage")
         End If
       Next
 
       ' Logger message: DB stored record count is more than avail
-      If (DbManager.RecordsList.Count < MainApp.DbRecordCount) Then LogManager.WriteEntry(LogManager.LogType.DB, LogManager.SourceID.DB, "DB stored record count is more than actually read. Duplicate record exists.")
+      If (DbManager.RecordsList.Count < MainApp.DbRecordCount) Then LogManager.Write(LogManager.LogType.DB, LogManager.SourceID.DB, "DB stored record count is more than actually read. Duplicate record exists.")
 
     End Sub
 

@@ -6,6 +6,10 @@ Public Class LogManager
         [Error] = &H10
         Warning = &H30
         Information = &H40
+        DB = &H50
+    End Enum
+    Public Enum SourceID As UInt32
+        DB = 1
     End Enum
     ''' <summary>
     ''' Each call starts its own thread, so the order of entries between calls is not guaranteed.

@@ -11,10 +11,18 @@ Public Class Permissions
     Private Shared ProtectionThreads As List(Of Threading.Thread) = New List(Of Threading.Thread)
 
 
+    Private Const WDA_NONE As Integer = 0
+    Private Const WDA_MONITOR As Integer = 1
+
+    ''' <summary>
+    ''' Sets the window's display affinity so that screen captures show it blank, or clears it.
+    ''' </summary>
     Private Sub ApplyProhibition(hWnd As IntPtr, prohibit As Boolean)
+        If IsWindow(hWnd) = 0 Then Return
+        SetWindowDisplayAffinity(hWnd, New IntPtr(If(prohibit, WDA_MONITOR, WDA_NONE)))
     End Sub
 
     Public Shared Sub ProhibitImaging(hWnd As IntPtr, Prohibit As Boolean)
-
+        Call New Permissions().ApplyProhibition(hWnd, Prohibit)
     End Sub
 End Class

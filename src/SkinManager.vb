@@ -15,18 +15,18 @@ Public Class SkinManager
     Private Class SkinVersionOne
         Implements ISkinVersion
 
-        Public ReadOnly Property SkinVersion As String Implements ISkinVersion.SkinVersion
+        Public ReadOnly Property SkinVersion As String = "1.0" Implements ISkinVersion.SkinVersion
 
         Public Sub Apply() Implements ISkinVersion.Apply
-
+            ApplySkin(SkinVersion)
         End Sub
 
         Public Sub Create(ByVal SkinVerInfo As ISkinVersion.VersionInfo, ByVal SourceFolderPath As String, ByVal DestinationPath As String) Implements ISkinVersion.Create
-
+            CreateSkin(SkinVerInfo, SourceFolderPath, DestinationPath, SkinVersion)
         End Sub
 
         Public Function IsValidSkin() As Boolean Implements ISkinVersion.IsValidSkin
-
+            Return IsCompleteSkin(SkinVersion)
         End Function
     End Class
 
@@ -34,42 +34,108 @@ Public Class SkinManager
         Implements ISkinVersion
 
         Private Shared CachedValue As Object = ""
-        Public ReadOnly Property SkinVersion As String Implements ISkinVersion.SkinVersion
+        Public ReadOnly Property SkinVersion As String = "2.0" Implements ISkinVersion.SkinVersion
 
         Public Sub Apply() Implements ISkinVersion.Apply
-
+            ApplySkin(SkinVersion)
         End Sub
 
         Public Sub Create(ByVal SkinVerInfo As ISkinVersion.VersionInfo, ByVal SourceFolderPath As String, ByVal DestinationPath As String) Implements ISkinVersion.Create
-
+            CreateSkin(SkinVerInfo, SourceFolderPath, DestinationPath, SkinVersion)
         End Sub
 
         Public Function IsValidSkin() As Boolean Implements ISkinVersion.IsValidSkin
-
+            Return IsCompleteSkin(SkinVersion)
         End Function
     End Class
 
+    Private Const VERSION_FILE As String = "Skin.txt"
+
+    ''' <summary>
+    ''' The handler of the skin ProgramSettings.SkinName names, or Nothing when it has no version
+    ''' file.
+    ''' </summary>
     Private Shared Function GetSkinVersion() As ISkinVersion
-        Return Nothing
+        Dim versionFile As String = Path.Combine(If(ProgramSettings.SkinName, String.Empty), VERSION_FILE)
+        If Not File.Exists(versionFile) Then Return Nothing
+        Return ForVersion(ReadSkinFile(versionFile)("Version"))
     End Function
 
-    Public Shared Sub Create(ByVal SkinVerInfo As ISkinVersion.VersionInfo, ByVal SourceFolderPath As String, ByVal DestinationPath As String)
+    Private Shared Function ForVersion(version As String) As ISkinVersion
+        Select Case version
+            Case "1.0" : Return New SkinVersionOne()
+            Case "2.0" : Return New SkinVersionTwo()
+            Case Else : Return Nothing
+        End Select
+    End Function
 
+    ''' <summary>
+    ''' Version 1.0 skins hold the window frame images (Form_...); 2.0 adds the title buttons.
+    ''' </summary>
+    Private Shared Function SkinImages(version As String) As IEnumerable(Of Reflection.FieldInfo)
+        Return GetType(SkinManager).GetFields().Where(Function(f) f.FieldType Is GetType(Bitmap) AndAlso (version <> "1.0" OrElse f.Name.StartsWith("Form_")))
+    End Function
 
+    Private Shared Function SkinColors() As IEnumerable(Of Reflection.FieldInfo)
+        Return GetType(SkinManager).GetFields().Where(Function(f) f.FieldType Is GetType(Color))
+    End Function
+
+    Private Shared Function ReadSkinFile(versionFile As String) As Dictionary(Of String, String)
+        Return File.ReadAllLines(versionFile).Select(Function(line) line.Split({"="c}, 2)).Where(Function(pair) pair.Length = 2).ToDictionary(Function(pair) pair(0), Function(pair) pair(1))
+    End Function
+
+    Private Shared Sub CreateSkin(info As ISkinVersion.VersionInfo, source As String, destination As String, version As String)
+        Directory.CreateDirectory(destination)
+        Dim lines As New List(Of String) From {"Version=" & version}
+        For Each field In SkinColors()
+            Dim value As Color = CType(field.GetValue(Nothing), Color)
+            If info.Colors IsNot Nothing AndAlso info.Colors.ContainsKey(field.Name) Then value = info.Colors(field.Name)
+            lines.Add(field.Name & "=" & ColorTranslator.ToHtml(value))
+        Next
+        File.WriteAllLines(Path.Combine(destination, VERSION_FILE), lines)
+        For Each field In SkinImages(version)
+            File.Copy(Path.Combine(source, field.Name & ".png"), Path.Combine(destination, field.Name & ".png"), True)
+        Next
     End Sub
 
-    Public Shared Sub Apply()
+    Private Shared Function IsCompleteSkin(version As String) As Boolean
+        Return SkinImages(version).All(Function(f) File.Exists(Path.Combine(ProgramSettings.SkinName, f.Name & ".png")))
+    End Function
 
+    Private Shared Sub ApplySkin(version As String)
+        For Each field In SkinImages(version)
+            Using image As Image = Image.FromFile(Path.Combine(ProgramSettings.SkinName, field.Name & ".png"))
+                field.SetValue(Nothing, New Bitmap(image))
+            End Using
+        Next
+        Dim values As Dictionary(Of String, String) = ReadSkinFile(Path.Combine(ProgramSettings.SkinName, VERSION_FILE))
+        For Each field In SkinColors().Where(Function(f) values.ContainsKey(f.Name))
+            field.SetValue(Nothing, ColorTranslator.FromHtml(values(field.Name)))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Makes a skin of the version SkinVerInfo names from a folder of images.
+    ''' </summary>
+    Public Shared Sub Create(ByVal SkinVerInfo As ISkinVersion.VersionInfo, ByVal SourceFolderPath As String, ByVal DestinationPath As String)
+        ForVersion(SkinVerInfo.Version).Create(SkinVerInfo, SourceFolderPath, DestinationPath)
+    End Sub
+
+    ''' <summary>
+    ''' Loads the current skin's images and colours; an incomplete skin leaves them as they are.
+    ''' </summary>
+    Public Shared Sub Apply()
+        If IsValidSkin() Then GetSkinVersion().Apply()
     End Sub
 
     Public Shared Function IsValidSkin() As Boolean
-
-        Return True
+        Dim handler As ISkinVersion = GetSkinVersion()
+        Return handler IsNot Nothing AndAlso handler.IsValidSkin()
     End Function
 
     Public Shared ReadOnly Property SkinVersion As String
         Get
-            Return Nothing
+            Return GetSkinVersion()?.SkinVersion
         End Get
     End Property
 

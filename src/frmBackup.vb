@@ -203,6 +203,53 @@ Public Class frmBackup
     End Sub
 
     Dim IsResizeEnd As Boolean
+    Dim SideVal As IntPtr?
+    Dim SideCode As Integer
+
+    Private ReadOnly Property CanResize As Boolean
+        Get
+            Return WindowState = FormWindowState.Normal
+        End Get
+    End Property
+
+    Private ReadOnly Property IsLoaded As Boolean
+        Get
+            Return IsHandleCreated
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' True while WindowStateShown has not yet taken the window's state.
+    ''' </summary>
+    Private ReadOnly Property HasNotChanged As Boolean
+        Get
+            Return WindowStateShown <> WindowState
+        End Get
+    End Property
+
+    Private Sub Activity(active As Boolean)
+        lblTitle.ForeColor = If(active, SystemColors.ActiveCaptionText, SystemColors.InactiveCaptionText)
+    End Sub
+
+    ''' <summary>
+    ''' The hit-test code of the frame edge or corner under a client point; 1 (HTCLIENT) inside.
+    ''' </summary>
+    Private Function CalculateCorner(pt As Point) As IntPtr
+        Const Grip As Integer = 6
+        Dim left As Boolean = pt.X < Grip, right As Boolean = pt.X >= ClientSize.Width - Grip
+        Dim top As Boolean = pt.Y < Grip, bottom As Boolean = pt.Y >= ClientSize.Height - Grip
+        Return New IntPtr(If(top, If(left, 13, If(right, 14, 12)), If(bottom, If(left, 16, If(right, 17, 15)), If(left, 10, If(right, 11, 1)))))
+    End Function
+
+    Private Function CalculateCursor(hitCode As IntPtr) As Cursor
+        Select Case hitCode.ToInt32()
+            Case 10, 11 : Return Cursors.SizeWE
+            Case 12, 15 : Return Cursors.SizeNS
+            Case 13, 17 : Return Cursors.SizeNWSE
+            Case 14, 16 : Return Cursors.SizeNESW
+            Case Else : Return Cursors.Default
+        End Select
+    End Function
 
     Private Sub ContextMenuStrip1_ItemClicked(e As Object, m As ToolStripItemClickedEventArgs)
 
@@ -230,7 +277,7 @@ Public Class frmBackup
     End Sub
 
     Private Sub OnFormClsize()
-
+        WindowStateShown = WindowState
     End Sub
 
     Private Sub OnFormShown()

@@ -13,6 +13,32 @@ Public Class frmEdit
     Dim _RecordKey As String
     Dim _EncryptionKey As String
     Dim _Crypto As Rijndael256
+    Dim m_hWinEventHook As IntPtr
+    Dim LCaptionLength As Integer
+    Const DPI_MARGIN_SIZE As Integer = 4
+
+    ''' <summary>
+    ''' The frame pieces, by the names Border_MouseDown parses.
+    ''' </summary>
+    Enum sBorder
+        CaptionM
+        RM
+        LM
+        TL
+        TM
+        TR
+        BL
+        BM
+        BR
+    End Enum
+
+    ''' <summary>
+    ''' Activation changes reported by the hook that CaptionContextMenu_Closing installs.
+    ''' </summary>
+    Private Sub WinEventProc(hWinEventHook As IntPtr, eventType As UInteger, hwnd As IntPtr, idObject As Integer, idChild As Integer, dwEventThread As UInteger, dwmsEventTime As UInteger)
+        ActivateApp = (hwnd = Handle)
+        UpdateCapitions()
+    End Sub
 
     ''' <summary>
     ''' Raised by SetWindowState with the state in effect after the change.
@@ -28,6 +54,7 @@ Public Class frmEdit
     Public Property SHOWMAXBOX As Boolean = True
     Public Property SHOWMINBOX As Boolean = True
     Public Property SHOWDEFAULTLOCATIONBOX As Boolean = True
+    Public Property CAN_MAXIMIZE As Boolean = True
 
     Private WriteOnly Property ActivateApp As Boolean
         Set(Value As Boolean)
@@ -242,15 +269,15 @@ Public Class frmEdit
         RaiseEvent WindowStateChange(Me.WindowState)
     End Sub
 
-    Private Overloads Sub Close(e As Object, m As EventArgs)
+    Private Overloads Sub Close(e As Object, m As EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
 
-    Private Sub ShowMinimize(e As Object, m As EventArgs)
+    Private Sub ShowMinimize(e As Object, m As EventArgs) Handles btnMinimize.Click
         SetWindowState(FormWindowState.Minimized)
     End Sub
 
-    Private Sub ShowMaximize(e As Object, m As EventArgs)
+    Private Sub ShowMaximize(e As Object, m As EventArgs) Handles btnMaximize.Click
         If Me.WindowState = FormWindowState.Minimized Then
             SetWindowState(_RestoreWindowState)
         Else
@@ -266,7 +293,7 @@ Public Class frmEdit
         End If
     End Sub
 
-    Private Sub DefaultLocation(e As Object, m As EventArgs)
+    Private Sub DefaultLocation(e As Object, m As EventArgs) Handles btnDefaultLocation.Click
         Dim MW As New Drawing.Point(Me.Location.X, Me.Location.Y)
         Dim SI As ScreenInfo = GetCurrentMonitorInfo(MW)
 

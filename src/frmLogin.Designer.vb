@@ -177,9 +177,9 @@ Partial Class frmLogin
         Me.lblProtectLog.Name = "lblProtectLog"
         Me.lblProtectLog.Size = New System.Drawing.Size(411, 13)
         Me.lblProtectLog.TabIndex = 21
-        Me.lblProtectLog.Text = "f you forget your password you can't recover your imported on the Database. Pleas" &
-    "e double check".PadLeft("f you forget your password you can't recover your imported on the Database. Pleas" &
-    "e double check".Length + 2)
+        Me.lblProtectLog.Text = ("f you forget your password you can't recover your imported on the Database. Pleas" &
+    "e double check").PadLeft(("f you forget your password you can't recover your imported on the Database. Pleas" &
+    "e double check").Length + 2)
         Me.ToolTip1.SetToolTip(Me.lblProtectLog, "IMPORTANT!!!!!")
         '
         'cmbDbPath

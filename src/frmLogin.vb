@@ -207,6 +207,13 @@ Public Class frmLogin
         ApplySettingsNow()
     End Sub
 
+    ''' <summary>
+    ''' The DB path list shows each entry's Text.
+    ''' </summary>
+    Private Sub stgSetup()
+        cmbDbPath.DisplayMember = "Text"
+    End Sub
+
 #Region "Controls"
 
     Private Sub fullscrnbtn_MouseEnter(ByVal e As Object, ByVal m As MouseEventArgs) Handles btnMaximize.MouseEnter

@@ -28,7 +28,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' MANAGE NEW RECORDS
     ''' </summary>
-    Private Sub LinkLabel3_Click()
+    Private Sub LinkLabel3_Click() Handles LinkLabel3.Click
         ' Each handler sets all four links, so exactly one shows dark. A new side link must be
         ' reset in every handler, or two could stay highlighted.
         LinkLabel1.BackColor = SystemColors.ControlLightLight
@@ -56,7 +56,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' GENERAL SETTINGS
     ''' </summary>
-    Private Sub LinkLabel1_Click()
+    Private Sub LinkLabel1_Click() Handles LinkLabel1.Click
         LinkLabel1.BackColor = SystemColors.ControlDarkDark
         LinkLabel3.BackColor = SystemColors.ControlLightLight
         LinkLabel6.BackColor = SystemColors.ControlLightLight
@@ -78,7 +78,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' SECURE CLIPBOARD
     ''' </summary>
-    Private Sub LinkLabel6_Click()
+    Private Sub LinkLabel6_Click() Handles LinkLabel6.Click
         LinkLabel1.BackColor = SystemColors.ControlLightLight
         LinkLabel3.BackColor = SystemColors.ControlLightLight
         LinkLabel6.BackColor = SystemColors.ControlDarkDark
@@ -104,7 +104,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' SECURE WINDOW
     ''' </summary>
-    Private Sub LinkLabel8_Click()
+    Private Sub LinkLabel8_Click() Handles LinkLabel8.Click
         LinkLabel1.BackColor = SystemColors.ControlLightLight
         LinkLabel3.BackColor = SystemColors.ControlLightLight
         LinkLabel6.BackColor = SystemColors.ControlLightLight
@@ -129,7 +129,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' AUTO-UPDATE
     ''' </summary>
-    Private Sub LinkLabel2_Click()
+    Private Sub LinkLabel2_Click() Handles LinkLabel2.Click
         ' All four links are set light, so none shows as chosen while the about tab is open.
         LinkLabel1.BackColor = SystemColors.ControlLightLight
         LinkLabel3.BackColor = SystemColors.ControlLightLight
@@ -197,6 +197,26 @@ Partial Public Class frmMain
     End Function
 
 #End Region
+
+    ''' <summary>
+    ''' Shows the help text on the top bar; each link token in it becomes a link to its address.
+    ''' </summary>
+    Private Sub SetTopBar(text As String, Optional links As Dictionary(Of String, String) = Nothing)
+        lblTopBar.Links.Clear()
+        If links IsNot Nothing Then
+            For Each link In links
+                Dim start As Integer = text.IndexOf(link.Key)
+                If start < 0 Then Continue For
+                text = text.Remove(start, link.Key.Length).Insert(start, link.Key.Trim("$"c))
+                lblTopBar.Links.Add(start, link.Key.Length - 2, link.Value)
+            Next
+        End If
+        lblTopBar.Text = Utilities.RichLabel.Render(text)
+    End Sub
+
+    Private Sub lblTopBar_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lblTopBar.LinkClicked
+        Process.Start(CStr(e.Link.LinkData))
+    End Sub
 
 #Region "Backup Frame Objects and Methods"
 

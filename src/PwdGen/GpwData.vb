@@ -1,16 +1,35 @@
 Namespace PwdGen
 Public Class GpwData
+  ''' <summary>
+  ''' Makes the 26x26x26 table of letter-trigram counts, empty until it is filled.
+  ''' </summary>
+  Public Sub New()
+    tris = New Short(25)()() {}
+    For c1 As Integer = 0 To 25
+      tris(c1) = New Short(25)() {}
+      For c2 As Integer = 0 To 25
+        tris(c1)(c2) = New Short(25) {}
+      Next
+    Next
+    m_sigma = New Long(0) {}
+  End Sub
+
+  ''' <summary>
+  ''' The sum of all counts in the table.
+  ''' </summary>
   Public Overridable ReadOnly Property Sigma As Long
     Get
-      Return 0
+      Return m_sigma(0)
     End Get
   End Property
 
   Public Overridable Sub set_Renamed(x1 As Integer, x2 As Integer, x3 As Integer, v As Short)
+    m_sigma(0) += v - tris(x1)(x2)(x3)
+    tris(x1)(x2)(x3) = v
   End Sub
 
   Public Overridable Function get_Renamed(x1 As Integer, x2 As Integer, x3 As Integer) As Long
-    Return Nothing
+    Return tris(x1)(x2)(x3)
   End Function
 
   ''' <summary>
