@@ -1,5 +1,6 @@
 Public Class LogManager
     Public Shared ProgramLogPath As String = My.Application.Info.DirectoryPath + "\ProgramLog.txt"
+    Private Shared ReadOnly WriteLock As New Object
 
 #Region "Write"
     Public Enum LogType
@@ -18,6 +19,9 @@ Public Class LogManager
         Dim thread1 As System.Threading.Thread =
                   New System.Threading.Thread(
                       Sub()
+                          ' One writer at a time: a second open of the file while another thread
+                          ' holds it fails with a sharing violation.
+                          SyncLock WriteLock
                           Using w As New System.IO.StreamWriter(ProgramLogPath, True)
                               ' Lines look like "date | time | Warning(7): text". The date and
                               ' time formats follow the current culture.
@@ -25,6 +29,7 @@ Public Class LogManager
                               w.Flush()
                               w.Close()
                           End Using
+                          End SyncLock
                       End Sub)
         thread1.Start()
     End Sub

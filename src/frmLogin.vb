@@ -216,13 +216,13 @@ Public Class frmLogin
 
 #Region "Controls"
 
-    Private Sub fullscrnbtn_MouseEnter(ByVal e As Object, ByVal m As MouseEventArgs) Handles btnMaximize.MouseEnter
+    Private Sub fullscrnbtn_MouseEnter(ByVal e As Object, ByVal m As EventArgs) Handles btnMaximize.MouseEnter
         If SHOWMAXBOX = True Then
             btnMaximize.Image = My.Resources.fscrn_btn_hevr
         End If
     End Sub
 
-    Private Sub fullscrnbtn_MouseLeave(ByVal e As Object, ByVal m As MouseEventArgs) Handles btnMaximize.MouseLeave
+    Private Sub fullscrnbtn_MouseLeave(ByVal e As Object, ByVal m As EventArgs) Handles btnMaximize.MouseLeave
         If SHOWMAXBOX = True Then
             btnMaximize.Image = My.Resources.fscrn_btn_out
         End If
@@ -242,13 +242,13 @@ Public Class frmLogin
         End Select
     End Sub
 
-    Private Sub defloc_MouseEnter(ByVal e As Object, ByVal m As MouseEventArgs) Handles btnDefaultLocation.MouseEnter
+    Private Sub defloc_MouseEnter(ByVal e As Object, ByVal m As EventArgs) Handles btnDefaultLocation.MouseEnter
         If SHOWDEFAULTLOCATIONBOX = True Then
             btnDefaultLocation.Image = My.Resources.dfltXNY_btn_hevr
         End If
     End Sub
 
-    Private Sub defloc_MouseLeave(ByVal e As Object, ByVal m As MouseEventArgs) Handles btnDefaultLocation.MouseLeave
+    Private Sub defloc_MouseLeave(ByVal e As Object, ByVal m As EventArgs) Handles btnDefaultLocation.MouseLeave
         If SHOWDEFAULTLOCATIONBOX = True Then
             btnDefaultLocation.Image = My.Resources.dfltXNY_btn_out
         End If

@@ -82,11 +82,11 @@ Public Class frmSettings
     ''' The left, middle and right caption pieces share one hover handler, so the whole title bar
     ''' reacts as a single strip when the pointer crosses between the pieces.
     ''' </summary>
-    Private Sub SmSettings_MouseEnter(ByVal e As Object, ByVal m As MouseEventArgs) Handles CaptionR.MouseEnter, CaptionM.MouseEnter, CaptionL.MouseEnter
+    Private Sub SmSettings_MouseEnter(ByVal e As Object, ByVal m As EventArgs) Handles CaptionR.MouseEnter, CaptionM.MouseEnter, CaptionL.MouseEnter
         SkinEventHandlers.MouseEnter(e, m)
     End Sub
 
-    Private Sub SmSettings_MouseLeave(ByVal e As Object, ByVal m As MouseEventArgs) Handles CaptionR.MouseLeave, CaptionM.MouseLeave, CaptionL.MouseLeave
+    Private Sub SmSettings_MouseLeave(ByVal e As Object, ByVal m As EventArgs) Handles CaptionR.MouseLeave, CaptionM.MouseLeave, CaptionL.MouseLeave
         SkinEventHandlers.MouseLeave(e, m)
     End Sub
 
