@@ -1,0 +1,48 @@
+Public Class WindowsTests
+    ''' <summary>
+    ''' J8: the message box opens with the controls its code uses.
+    ''' </summary>
+    <Fact>
+    Public Sub MessageBoxOpensWithItsControls()
+        Dim box = Shown(Of frmMsgBox)()
+        For Each part As Control In {box.lblIcon, box.lblBody, box.btn1, box.btn2, box.btn3, box.CaptionM, box.lblTitle, box.btnClose,
+                                     box.btnMinimize, box.btnMaximize, box.btnDefaultLocation, box.BorderTL, box.BorderBR, box.CaptionL, box.CaptionR}
+            Assert.Same(box, part.FindForm())
+            Assert.True(part.Visible)
+        Next
+        Assert.True(box.lblBody.Width > 0)
+        box.Close()
+    End Sub
+
+    ''' <summary>
+    ''' J8: the settings window opens; RenewSkin puts the skin's colours on its keypad, and the
+    ''' caption pieces take the hover colour while the pointer is over them.
+    ''' </summary>
+    <Fact>
+    Public Sub SettingsWindowRenewsItsSkinAndAnswersHover()
+        Dim settings = Shown(Of frmSettings)()
+        settings.RenewSkin()
+        Assert.Equal(SkinManager.Form_BackColor_Activate, settings.NumPadMain.BackColor)
+        For Each piece As Control In {settings.CaptionL, settings.CaptionM, settings.CaptionR}
+            Raise(piece, "OnMouseEnter", EventArgs.Empty)
+            Assert.Equal(ControlPaint.Light(SkinManager.Form_BackColor_Activate), piece.BackColor)
+            Raise(piece, "OnMouseLeave", EventArgs.Empty)
+            Assert.Equal(SkinManager.Form_BackColor_Activate, piece.BackColor)
+        Next
+        settings.Close()
+    End Sub
+
+    ''' <summary>
+    ''' J9: the search window opens with its advanced-find panel.
+    ''' </summary>
+    <Fact>
+    Public Sub SearchWindowOpensWithItsAdvancedFindPanel()
+        Dim search = Shown(Of frmTest)()
+        Assert.True(search.PanelAdvancedFind.Visible)
+        For Each field As Control In {search.txtFindTitle, search.txtFindUsername, search.txtFindURL, search.txtFindMemo}
+            Assert.Same(search.PanelAdvancedFind, field.Parent)
+            Assert.True(field.Visible)
+        Next
+        search.Close()
+    End Sub
+End Class
