@@ -1,5 +1,3 @@
-Imports Newtonsoft.Json.Linq
-
 Public Class Chech4Update
 
 

@@ -76,7 +76,8 @@ Public Class ProgramSettings
     ''' </summary>
     Public Shared Sub Load()
         If Not IO.File.Exists(SettingsPath) Then Return
-        Dim values = Newtonsoft.Json.Linq.JObject.Parse(IO.File.ReadAllText(SettingsPath))
+        Dim values = Newtonsoft.Json.JsonConvert.DeserializeObject(Of JObject)(IO.File.ReadAllText(SettingsPath),
+            New Newtonsoft.Json.JsonSerializerSettings With {.DateParseHandling = Newtonsoft.Json.DateParseHandling.None})
         For Each setting In StoredProperties().Where(Function(p) values(p.Name) IsNot Nothing)
             setting.SetValue(Nothing, values(setting.Name).ToObject(setting.PropertyType))
         Next

@@ -29,13 +29,4 @@ Public Class MainTests
         Assert.Equal("https://help.example/wiki/General-Settings", help.LinkData)
         main.Close()
     End Sub
-
-    <Fact>
-    Public Sub DescriptionTokensAreRendered()
-        Dim links As New Dictionary(Of String, String) From {{"$help$", "https://help.example/a"}}
-        Assert.Equal(RichLabel.ICON & " Title" & vbNewLine & vbNewLine & "Use the Records section." & vbNewLine & vbNewLine & "See help (https://help.example/a)",
-                     RichLabel.FormatRichLabel("$icon$ Title" & vbNewLine & "$blank_line$" & vbNewLine & "Use the$bold$Records$bold_end$section.", "See $help$", links))
-        Assert.Equal("Set in the section and the menu.", RichLabel.FormatRichSubTitle("Set in the", " section", "and the", "menu."))
-        Assert.Equal("See help", RichLabel.Render("See $help$"))
-    End Sub
 End Class

@@ -16,12 +16,12 @@ Public Class SettingsTests
         ProgramSettings.RandomPassCharGroup = {"Checked, ABC", "", "", "", "", "0123"}
         ProgramSettings.RandomPassLenght = 14
         ProgramSettings.RandomPassCount = 3
-        ProgramSettings.RandomPassPattern = "aA0"
+        ProgramSettings.RandomPassPattern = "2026-12-01T10:30:00Z"
         ProgramSettings.ZeroAtFirst = True
         ProgramSettings.DashAtFirstAndLast = False
         ProgramSettings.UnderscoreAtFirstAndLast = True
         ProgramSettings.FormProperties = New Dictionary(Of String, ProgramSettings.StoreFormProperties) From {
-            {"frmMain", New ProgramSettings.StoreFormProperties With {.RECT = New Rectangle(10, 20, 800, 600), .WindowsState = FormWindowState.Maximized, .FolderName = "Mail", .LastUpdateUTCstr = "2026-12-01 10:30"}}}
+            {"frmMain", New ProgramSettings.StoreFormProperties With {.RECT = New Rectangle(10, 20, 800, 600), .WindowsState = FormWindowState.Maximized, .FolderName = "Mail", .LastUpdateUTCstr = "2026-12-01T10:30:00Z"}}}
         ProgramSettings.Save()
 
         ProgramSettings.DatabasePath = "" : ProgramSettings.DatabasePathList = New List(Of String) : ProgramSettings.DatabaseBackupPath = ""
@@ -41,12 +41,12 @@ Public Class SettingsTests
         Assert.Equal(#2026-12-01 10:30:00#, ProgramSettings.LastCheck4Update)
         Assert.Equal({"Checked, ABC", "", "", "", "", "0123"}, ProgramSettings.RandomPassCharGroup)
         Assert.Equal({14, 3}, {ProgramSettings.RandomPassLenght, ProgramSettings.RandomPassCount})
-        Assert.Equal("aA0", ProgramSettings.RandomPassPattern)
+        Assert.Equal("2026-12-01T10:30:00Z", ProgramSettings.RandomPassPattern)
         Assert.Equal({True, False, True}, {ProgramSettings.ZeroAtFirst, ProgramSettings.DashAtFirstAndLast, ProgramSettings.UnderscoreAtFirstAndLast})
         Dim main As ProgramSettings.StoreFormProperties = ProgramSettings.FormProperties("frmMain")
         Assert.Equal(New Rectangle(10, 20, 800, 600), main.RECT)
         Assert.Equal(FormWindowState.Maximized, main.WindowsState)
-        Assert.Equal({"Mail", "2026-12-01 10:30"}, {main.FolderName, main.LastUpdateUTCstr})
+        Assert.Equal({"Mail", "2026-12-01T10:30:00Z"}, {main.FolderName, main.LastUpdateUTCstr})
     End Sub
 
     ''' <summary>

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class SkinTests
     ''' <summary>
     ''' A folder with one PNG per SkinManager image field, each of its own size.
