@@ -10,6 +10,12 @@ Public Class NumPad
         For Each digit As Char In "1234567890"
             Keys.Controls.Add(New Button With {.Text = digit, .Dock = DockStyle.Fill, .FlatStyle = FlatStyle.Flat})
         Next
+        For column As Integer = 1 To Keys.ColumnCount
+            Keys.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0F / Keys.ColumnCount))
+        Next
+        For row As Integer = 1 To Keys.RowCount
+            Keys.RowStyles.Add(New RowStyle(SizeType.Percent, 100.0F / Keys.RowCount))
+        Next
         Controls.Add(Keys)
     End Sub
 

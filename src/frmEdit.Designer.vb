@@ -605,7 +605,6 @@ Partial Class frmEdit
         Me.Controls.Add(Me.BorderRM)
         Me.Controls.Add(Me.BorderBM)
         Me.Controls.Add(Me.BorderLM)
-        Me.Controls.Add(Me.MainContainer)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.txtURL)
         Me.Controls.Add(Me.btnUp)
@@ -624,6 +623,7 @@ Partial Class frmEdit
         Me.Controls.Add(Me.btnOK)
         Me.Controls.Add(Me.txtMemo)
         Me.Controls.Add(Me.btnCopyURL)
+        Me.Controls.Add(Me.MainContainer)
         Me.KeyPreview = True
         Me.Name = "frmEdit"
         Me.Text = "Passwords"

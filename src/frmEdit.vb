@@ -62,7 +62,7 @@ Public Class frmEdit
         End Set
     End Property
 
-    Private Sub Caption_MouseDown(e As Object, m As MouseEventArgs)
+    Private Sub Caption_MouseDown(e As Object, m As MouseEventArgs) Handles CaptionM.MouseDown, lblTitle.MouseDown
         ' &HF012 sent as WM_SYSCOMMAND starts the system move loop as if the caption were dragged.
         ' ReleaseCapture comes first because the pressed control still holds the mouse capture.
         Dim wParam As IntPtr = New IntPtr(&HF012)
@@ -92,13 +92,13 @@ Public Class frmEdit
         UpdateCapitions()
     End Sub
 
-    Private Sub DoDoubleClick(e As Object, m As EventArgs)
+    Private Sub DoDoubleClick(e As Object, m As EventArgs) Handles CaptionM.DoubleClick, lblTitle.DoubleClick
         If CAN_MAXIMIZE Then
             SetMaximize()
         End If
     End Sub
 
-    Private Sub ShowMenu(e As Object, m As EventArgs)
+    Private Sub ShowMenu(e As Object, m As EventArgs) Handles imgTitleIcon.Click
         ' Counts the four command items. Hiding Close also hides the separator, so that step
         ' removes two. With everything hidden the count is 4 - 1 - 1 - 1 - 2 = -1, and no menu is
         ' shown.
@@ -156,7 +156,7 @@ Public Class frmEdit
         End If
     End Sub
 
-    Private Sub CaptionContextMenu_Closing(e As Object, m As ComponentModel.CancelEventArgs)
+    Private Sub CaptionContextMenu_Closing(e As Object, m As ComponentModel.CancelEventArgs) Handles CaptionContextMenu.Closing
         'アクティベートイベントを有効にする
         m_hWinEventHook = SetWinEventHook(4, 4, Nothing, AddressOf WinEventProc, Process.GetCurrentProcess.Id, Nothing, 0 Or 2)
     End Sub

@@ -308,6 +308,7 @@ Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Window
 
         Dim BrowseStocker = New With {.Text = name, .Hidden = path}
 
+        cmbDbPath.SelectedIndex = -1
         cmbDbPath.Items.Insert(0, BrowseStocker)
         cmbDbPath.SelectedItem = BrowseStocker
     End Sub

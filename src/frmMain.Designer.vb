@@ -120,7 +120,6 @@ Partial Class frmMain
         Me.lblTopBar.BackColor = System.Drawing.SystemColors.Info
         Me.lblTopBar.Dock = System.Windows.Forms.DockStyle.Top
         Me.lblTopBar.Name = "lblTopBar"
-        Me.lblTopBar.Padding = New System.Windows.Forms.Padding(6)
         Me.lblTopBar.Size = New System.Drawing.Size(900, 28)
         '
         'PanelLinks

@@ -87,11 +87,13 @@ Partial Class frmMsgBox
         '
         Me.MinimizeContextMenuItem.Text = "Minimize"
         Me.MinimizeContextMenuItem.Name = "MinimizeContextMenuItem"
+        AddHandler Me.MinimizeContextMenuItem.Click, AddressOf Me.MinimizeContextMenuItem_click
         '
         'MaximizeContextMenuItem
         '
         Me.MaximizeContextMenuItem.Text = "Maximize"
         Me.MaximizeContextMenuItem.Name = "MaximizeContextMenuItem"
+        AddHandler Me.MaximizeContextMenuItem.Click, AddressOf Me.MaximizeContextMenuItem_click
         '
         'DefaultLocationContextMenuItem
         '
@@ -106,6 +108,7 @@ Partial Class frmMsgBox
         '
         Me.ExitContextMenuItem.Text = "Close"
         Me.ExitContextMenuItem.Name = "ExitContextMenuItem"
+        AddHandler Me.ExitContextMenuItem.Click, AddressOf Me.ExitContextMenuItem_click
         '
         'BorderTM
         '

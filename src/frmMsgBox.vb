@@ -139,7 +139,7 @@ Partial Public Class frmMsgBox
 
     End Sub
 
-    Private Sub CaptionContextMenu_Closing(e As Object, m As System.ComponentModel.CancelEventArgs)
+    Private Sub CaptionContextMenu_Closing(e As Object, m As System.ComponentModel.CancelEventArgs) Handles CaptionContextMenu.Closing
         ' Clearing both flags here makes the next caption press count as a move again.
         contextMenuOn = False
         canContextMenuSizing = False

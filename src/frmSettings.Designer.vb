@@ -219,6 +219,7 @@ Partial Class frmSettings
         '
         'lblTitle
         '
+        Me.lblTitle.BackColor = System.Drawing.Color.Transparent
         Me.lblTitle.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lblTitle.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblTitle.Text = "Settings"

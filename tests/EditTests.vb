@@ -1,6 +1,6 @@
 Public Class EditTests
     ''' <summary>
-    ''' J4: the caption menu replays the caption buttons; the caption is sized from the system
+    ''' J4: the fields lie above the container; the caption menu replays the caption buttons; the caption is sized from the system
     ''' metrics the user32 stand-in reports (border 1, caption 23, edge 2).
     ''' </summary>
     <Fact>
@@ -9,6 +9,8 @@ Public Class EditTests
         Dim menu As ContextMenuStrip = edit.btnCopyURL.ContextMenuStrip
         Assert.Equal(1 + 23 + 2, edit.CaptionM.Height)
         Assert.Equal(1, edit.BorderBM.Height)
+        Dim field As Rectangle = edit.txtUser.Bounds
+        Assert.Same(edit.txtUser, edit.GetChildAtPoint(New Point(field.X + field.Width \ 2, field.Y + field.Height \ 2)))
 
         ChooseItem(menu, "mnuDefaultLocation")
         Dim area As Rectangle = Screen.FromPoint(edit.Location).WorkingArea

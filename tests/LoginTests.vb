@@ -24,6 +24,7 @@ Public Class LoginTests
         Assert.Equal("All files|*.*|PassNGuard database|*.PnGDB", filters)
         Assert.Equal({"second.PnGDB", "first.PnGDB", "(*) New Database"}, ListedNames(login))
         Assert.Equal("second.PnGDB", login.cmbDbPath.GetItemText(login.cmbDbPath.SelectedItem))
+        Assert.Equal("second.PnGDB", login.cmbDbPath.Text)
         login.Close()
     End Sub
 

@@ -1,6 +1,6 @@
 Public Class WindowsTests
     ''' <summary>
-    ''' J8: the message box opens with the controls its code uses.
+    ''' J8: the message box opens with the controls its code uses; its caption menu's Close closes it.
     ''' </summary>
     <Fact>
     Public Sub MessageBoxOpensWithItsControls()
@@ -11,7 +11,8 @@ Public Class WindowsTests
             Assert.True(part.Visible)
         Next
         Assert.True(box.lblBody.Width > 0)
-        box.Close()
+        box.CaptionM.ContextMenuStrip.Items("ExitContextMenuItem").PerformClick()
+        Assert.True(box.IsDisposed)
     End Sub
 
     ''' <summary>
