@@ -67,7 +67,7 @@ Public Class DbManager
       Return dbVerObj.IsMasterPassphrase()
     End If
 
-    Return True
+    Return False
   End Function
 
   Public Shared Function MakeBackup() As String

@@ -43,7 +43,7 @@ Public Class HardwareInfo
 
         ' SIDType=1 limits the query to user accounts, leaving out groups and well-known SIDs.
         For Each objAcc In New Management.ManagementObjectSearcher("Select * from Win32_Account Where SIDType=1").Get
-            List = (objAcc("caption").ToString.TrimStart("DESKTOP01"))
+            List = objAcc("caption").ToString
 
             If List.Contains(Environment.UserDomainName) Then
                 Accounts = Boolean.TrueString
@@ -59,7 +59,7 @@ Public Class HardwareInfo
             End If
         Next
         For Each objAcc In New Management.ManagementObjectSearcher("Select * from Win32_Account Where SIDType=1").Get
-            List = (objAcc("caption").ToString.TrimStart("DESKTOP01"))
+            List = objAcc("caption").ToString
 
             If List.Contains(Environment.UserDomainName) Then
                 Accounts = Boolean.TrueString
@@ -159,7 +159,7 @@ Public Class HardwareInfo
         Dim wmi As Management.ManagementObject
         For Each wmi In New Management.ManagementObjectSearcher("Select * from Win32_PhysicalMedia").Get
             strSerial = wmi("SerialNumber")
-            strSerial = strSerial.TrimStart()
+            strSerial = strSerial?.TrimStart()
             ' Only the first physical medium is read, with its leading blanks removed.
             Exit For
         Next

@@ -602,6 +602,7 @@ Partial Class frmEdit
         Me.Controls.Add(Me.btnShowPass)
         Me.Controls.Add(Me.btnShowMemo)
         Me.Controls.Add(Me.btnDown)
+        Me.Controls.Add(Me.BorderTM)
         Me.Controls.Add(Me.BorderRM)
         Me.Controls.Add(Me.BorderBM)
         Me.Controls.Add(Me.BorderLM)

@@ -14,6 +14,8 @@ Public Class frmEdit
     Dim _EncryptionKey As String
     Dim _Crypto As Rijndael256
     Dim m_hWinEventHook As IntPtr
+    ' Kept in a field so the delegate user32 calls back lives as long as the window.
+    Dim WinEventHandler As WinEventDelegate = AddressOf WinEventProc
     Dim LCaptionLength As Integer
     Const DPI_MARGIN_SIZE As Integer = 4
 
@@ -158,7 +160,7 @@ Public Class frmEdit
 
     Private Sub CaptionContextMenu_Closing(e As Object, m As ComponentModel.CancelEventArgs) Handles CaptionContextMenu.Closing
         'アクティベートイベントを有効にする
-        m_hWinEventHook = SetWinEventHook(4, 4, Nothing, AddressOf WinEventProc, Process.GetCurrentProcess.Id, Nothing, 0 Or 2)
+        m_hWinEventHook = SetWinEventHook(4, 4, Nothing, WinEventHandler, Process.GetCurrentProcess.Id, Nothing, 0)
     End Sub
 
     Private Sub ResizeAllElements(e As Boolean)
@@ -265,7 +267,7 @@ Public Class frmEdit
 
     Private Sub SetWindowState(e As FormWindowState)
         Me.WindowState = e
-        _RestoreWindowState = e
+        If e <> FormWindowState.Minimized Then _RestoreWindowState = e
         RaiseEvent WindowStateChange(Me.WindowState)
     End Sub
 

@@ -41,7 +41,8 @@ Public Class LoginTests
 
     ''' <summary>
     ''' The title bar, with the "Fullscreen" screen-size preference: the window opens maximized,
-    ''' default location (a hidden button) caps its size, minimize minimizes, close saves the settings.
+    ''' hovering the maximize and default-location buttons swaps their images, default location (a
+    ''' hidden button) caps its size, minimize minimizes, close saves the settings.
     ''' </summary>
     <Fact>
     Public Sub TitleBarOfAFullscreenLoginWindow()
@@ -56,6 +57,10 @@ Public Class LoginTests
             UserPreference.ScreenSize = "Normal"
         End Try
         Assert.Equal(FormWindowState.Maximized, states.First())
+        For Each button As Control In {login.btnMaximize, login.btnDefaultLocation}
+            Raise(button, "OnMouseEnter", EventArgs.Empty)
+            Raise(button, "OnMouseLeave", EventArgs.Empty)
+        Next
         Raise(login.btnDefaultLocation, "OnClick", EventArgs.Empty)
         Assert.Equal(Screen.PrimaryScreen.WorkingArea.Size, login.MaximumSize)
         login.btnMinimize.PerformClick()

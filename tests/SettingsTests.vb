@@ -50,13 +50,18 @@ Public Class SettingsTests
     End Sub
 
     ''' <summary>
-    ''' J13: an entry goes to ProgramLog.txt beside the program as "type(source): text".
+    ''' J13: an entry goes to ProgramLog.txt beside the program as "type(source): text"; entries
+    ''' written close together all arrive.
     ''' </summary>
     <Fact>
     Public Sub LogWriteAppendsALine()
         Dim text As String = "entry " & Guid.NewGuid().ToString()
-        LogManager.Write(LogManager.LogType.Warning, 7, text)
+        For i As Integer = 1 To 20
+            LogManager.Write(LogManager.LogType.Warning, 7, text & " " & i)
+        Next
         Assert.Equal(Path.Combine(Path.GetDirectoryName(GetType(LogManager).Assembly.Location), "ProgramLog.txt"), LogManager.ProgramLogPath.Replace("\", "/"))
-        Assert.True(TestLog.WaitFor("Warning(7): " & text))
+        For i As Integer = 1 To 20
+            Assert.True(TestLog.WaitFor("Warning(7): " & text & " " & i & vbLf))
+        Next
     End Sub
 End Class

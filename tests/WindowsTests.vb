@@ -17,7 +17,8 @@ Public Class WindowsTests
 
     ''' <summary>
     ''' J8: the settings window opens; RenewSkin puts the skin's colours on its keypad, and the
-    ''' caption pieces take the hover colour while the pointer is over them.
+    ''' caption pieces take the hover colour while the pointer is over them; closing disposes its
+    ''' components.
     ''' </summary>
     <Fact>
     Public Sub SettingsWindowRenewsItsSkinAndAnswersHover()
@@ -30,7 +31,10 @@ Public Class WindowsTests
             Raise(piece, "OnMouseLeave", EventArgs.Empty)
             Assert.Equal(SkinManager.Form_BackColor_Activate, piece.BackColor)
         Next
+        Dim toolTipDisposed As Boolean
+        AddHandler settings.ToolTip1.Disposed, Sub() toolTipDisposed = True
         settings.Close()
+        Assert.True(toolTipDisposed)
     End Sub
 
     ''' <summary>
