@@ -204,8 +204,9 @@ Public Class frmCheck4Update
         ' Option Strict is off, so each half is a Double and Point rounds it to Integer, e.g. a
         ' 1920x1080 screen at (0, 0) and a 620x438 form give (650, 321). Centering uses Bounds, not
         ' the working area, offset by the screen's own origin.
-        Dim NewLocation As Point = New Point(Screen.FromHandle(Handle).Bounds.X + (Screen.FromHandle(Handle).Bounds.Width / 2) - (Size.Width / 2),
-                         Screen.FromHandle(Handle).Bounds.Y + (Screen.FromHandle(Handle).Bounds.Height / 2) - (Size.Height / 2))
+        Dim ScreenBounds As Rectangle = Screen.FromHandle(Handle).Bounds
+        Dim NewLocation As Point = New Point(ScreenBounds.X + (ScreenBounds.Width / 2) - (Size.Width / 2),
+                         ScreenBounds.Y + (ScreenBounds.Height / 2) - (Size.Height / 2))
         ' Setting Manual keeps the explicit Location from being replaced by the start-position
         ' rule.
         Me.StartPosition = FormStartPosition.Manual
