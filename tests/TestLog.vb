@@ -11,11 +11,12 @@ Public Module TestLog
     End Function
 
     ''' <summary>
-    ''' Reads the log while letting LogManager's threads go on writing to it.
+    ''' Reads the log through cat: under Mono an open of our own, made while a writer holds the
+    ''' file, keeps that writer's share mode alive and the next writer fails.
     ''' </summary>
     Private Function ReadShared() As String
-        Using reader As New StreamReader(New FileStream(LogManager.ProgramLogPath, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
-            Return reader.ReadToEnd()
+        Using reader As Process = Process.Start(New ProcessStartInfo("cat", """" & LogManager.ProgramLogPath.Replace("\", "/") & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Return reader.StandardOutput.ReadToEnd()
         End Using
     End Function
 End Module
