@@ -92,7 +92,7 @@ Partial Class frmLogin
         'RestoreToolStripMenuItem
         '
         Me.RestoreToolStripMenuItem.Enabled = False
-        Me.RestoreToolStripMenuItem.Image = CType(resources.GetObject("yIcM4xwFll.Image"), System.Drawing.Image)
+        Me.RestoreToolStripMenuItem.Image = CType(resources.GetObject("RestoreToolStripMenuItem.Image"), System.Drawing.Image)
         Me.RestoreToolStripMenuItem.Name = "RestoreToolStripMenuItem"
         Me.RestoreToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
         Me.RestoreToolStripMenuItem.Text = "Restore"
@@ -124,7 +124,7 @@ Partial Class frmLogin
         '
         'CloseToolStripMenuItem
         '
-        Me.CloseToolStripMenuItem.Image = CType(resources.GetObject("PHJMLqnRgO.Image"), System.Drawing.Image)
+        Me.CloseToolStripMenuItem.Image = CType(resources.GetObject("CloseToolStripMenuItem.Image"), System.Drawing.Image)
         Me.CloseToolStripMenuItem.Name = "CloseToolStripMenuItem"
         Me.CloseToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
         Me.CloseToolStripMenuItem.Text = "Close"
