@@ -132,18 +132,18 @@ Public Class frmCheck4Update
     ''' The form has no border, so the native message is sent on a press over the form, the notes
     ''' box or the icon.
     ''' </summary>
-    Private Sub frmMsgBox_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown, lblBody.MouseDown, lblIcon.MouseDown
+    Private Sub frmCheck4Update_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown, lblBody.MouseDown, lblIcon.MouseDown
         NativeMethods.DefWndProc(Handle, &HA1, 2, 0)
     End Sub
 
-    Private Sub frmMsgBox_MouseUp(sender As Object, e As MouseEventArgs) Handles Me.MouseUp, lblBody.MouseUp, lblIcon.MouseUp
+    Private Sub frmCheck4Update_MouseUp(sender As Object, e As MouseEventArgs) Handles Me.MouseUp, lblBody.MouseUp, lblIcon.MouseUp
         NativeMethods.DefWndProc(Handle, &HA2, 2, 0)
     End Sub
 
-    Private Sub frmMsgBox_MouseMove(sender As Object, e As EventArgs) Handles Me.Click, lblBody.Click, lblIcon.Click
+    Private Sub frmCheck4Update_Click(sender As Object, e As EventArgs) Handles Me.Click, lblBody.Click, lblIcon.Click
     End Sub
 
-    Private Sub frmMsgBox_MouseDoubleClick(sender As Object, e As EventArgs) Handles Me.DoubleClick, lblBody.DoubleClick, lblIcon.DoubleClick
+    Private Sub frmCheck4Update_DoubleClick(sender As Object, e As EventArgs) Handles Me.DoubleClick, lblBody.DoubleClick, lblIcon.DoubleClick
     End Sub
 
     Protected Overrides Sub OnShown(ByVal e As EventArgs)

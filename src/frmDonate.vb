@@ -142,7 +142,7 @@ Public Class frmDonate
         End If
     End Sub
 
-    Private Sub BorderLM_MouseMove(ByVal e As Object, ByVal m As System.Windows.Forms.MouseEventArgs) Handles CaptionM.MouseMove, lblTitle.MouseMove, CaptionL.MouseMove, CaptionR.MouseMove, imgTitleIcon.MouseMove, MainContainer.MouseMove
+    Private Sub CaptionM_MouseMove(ByVal e As Object, ByVal m As System.Windows.Forms.MouseEventArgs) Handles CaptionM.MouseMove, lblTitle.MouseMove, CaptionL.MouseMove, CaptionR.MouseMove, imgTitleIcon.MouseMove, MainContainer.MouseMove
         Cursor = Cursors.Default
         ' Moving over CaptionR clears capimgRes as well as resetting the cursor.
         If CaptionR Is e Then capimgRes = False
@@ -273,7 +273,7 @@ Public Class frmDonate
     Private Sub progProgress_ValueChanged(e As Object, m As EventArgs)
     End Sub
 
-    Private Sub frmProgress_Load(e As Object, m As EventArgs) Handles Me.Load
+    Private Sub frmDonate_Load(e As Object, m As EventArgs) Handles Me.Load
     End Sub
 
     Private Sub lnkBitcoin_LinkClicked(e As Object, m As LinkLabelLinkClickedEventArgs) Handles lnkBitcoin.LinkClicked

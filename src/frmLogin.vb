@@ -216,25 +216,25 @@ Public Class frmLogin
 
 #Region "Controls"
 
-    Private Sub fullscrnbtn_MouseEnter(ByVal e As Object, ByVal m As EventArgs) Handles btnMaximize.MouseEnter
+    Private Sub btnMaximize_MouseEnter(ByVal e As Object, ByVal m As EventArgs) Handles btnMaximize.MouseEnter
         If SHOWMAXBOX = True Then
             btnMaximize.Image = My.Resources.fscrn_btn_hevr
         End If
     End Sub
 
-    Private Sub fullscrnbtn_MouseLeave(ByVal e As Object, ByVal m As EventArgs) Handles btnMaximize.MouseLeave
+    Private Sub btnMaximize_MouseLeave(ByVal e As Object, ByVal m As EventArgs) Handles btnMaximize.MouseLeave
         If SHOWMAXBOX = True Then
             btnMaximize.Image = My.Resources.fscrn_btn_out
         End If
     End Sub
 
-    Private Sub Mintrsbtn_Click(ByVal e As Object, ByVal m As EventArgs) Handles btnMinimize.Click
+    Private Sub btnMinimize_Click(ByVal e As Object, ByVal m As EventArgs) Handles btnMinimize.Click
         If SHOWMINBOX = True Then
             Me.WindowState = FormWindowState.Minimized
         End If
     End Sub
 
-    Private Sub Closbtn_Click(ByVal e As Object, ByVal m As EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(ByVal e As Object, ByVal m As EventArgs) Handles btnClose.Click
         Select Case SHOWCLOSEBOX
             Case True
 
@@ -242,19 +242,19 @@ Public Class frmLogin
         End Select
     End Sub
 
-    Private Sub defloc_MouseEnter(ByVal e As Object, ByVal m As EventArgs) Handles btnDefaultLocation.MouseEnter
+    Private Sub btnDefaultLocation_MouseEnter(ByVal e As Object, ByVal m As EventArgs) Handles btnDefaultLocation.MouseEnter
         If SHOWDEFAULTLOCATIONBOX = True Then
             btnDefaultLocation.Image = My.Resources.dfltXNY_btn_hevr
         End If
     End Sub
 
-    Private Sub defloc_MouseLeave(ByVal e As Object, ByVal m As EventArgs) Handles btnDefaultLocation.MouseLeave
+    Private Sub btnDefaultLocation_MouseLeave(ByVal e As Object, ByVal m As EventArgs) Handles btnDefaultLocation.MouseLeave
         If SHOWDEFAULTLOCATIONBOX = True Then
             btnDefaultLocation.Image = My.Resources.dfltXNY_btn_out
         End If
     End Sub
 
-    Private Sub defloc_Click(ByVal e As Object, ByVal m As EventArgs) Handles btnDefaultLocation.Click
+    Private Sub btnDefaultLocation_Click(ByVal e As Object, ByVal m As EventArgs) Handles btnDefaultLocation.Click
         If SHOWDEFAULTLOCATIONBOX = True Then
             btnDefaultLocation.Image = My.Resources.dfltXNY_btn_out
             ' This caps the size at the primary screen working area, even when the form sits on
@@ -281,7 +281,7 @@ Public Class frmLogin
 
 #End Region
 
-    Private Sub frmMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub frmLogin_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
 
     End Sub
 
@@ -289,7 +289,7 @@ Public Class frmLogin
 ''' <summary>
 ''' This raises WindowStateChange with Normal before saving, even when the form is maximized.
 ''' </summary>
-Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+Private Sub frmLogin_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         RaiseEvent WindowStateChange(FormWindowState.Normal)
         ProgramSettings.Save()
         If IsOnClosingFired Then

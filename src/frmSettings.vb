@@ -159,7 +159,7 @@ Public Class frmSettings
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Protected Overrides Sub OnFormClosing(e As FormClosingEventArgs)
-        ' The base call raises FormClosing, which MainForm_FormClosing handles; dropping it would
+        ' The base call raises FormClosing, which frmSettings_FormClosing handles; dropping it would
         ' stop that handler from running.
         MyBase.OnFormClosing(e)
     End Sub
@@ -193,7 +193,7 @@ Public Class frmSettings
 
 
 #Region "FormLoadClose"
-    Private Sub MainForm_FormClosing(ByVal e As Object, ByVal m As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmSettings_FormClosing(ByVal e As Object, ByVal m As FormClosingEventArgs) Handles Me.FormClosing
     End Sub
 
 
