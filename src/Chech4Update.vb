@@ -4,15 +4,15 @@ Public Class Chech4Update
     ''' <summary>
     ''' Runs once, on first use of the class; each field sends its own request.
     ''' </summary>
-    Public Shared Product_Name As String = GetJIOSON(GetResponse(Apis.update))("name")
-    Public Shared Product_Version As String = GetJIOSON(GetResponse(Apis.update))("version")
-    Public Shared Release_Date As Date = GetJIOSON(GetResponse(Apis.update))("date")
+    Public Shared Product_Name As String = GetJson(GetResponse(Apis.update))("name")
+    Public Shared Product_Version As String = GetJson(GetResponse(Apis.update))("version")
+    Public Shared Release_Date As Date = GetJson(GetResponse(Apis.update))("date")
     Public Shared Download_URL As New List(Of String)
     Public Shared ChangeLogs As New List(Of String)
 
 
     Shared Sub New()
-        Dim document As JObject = GetJIOSON(GetResponse(Apis.update))
+        Dim document As JObject = GetJson(GetResponse(Apis.update))
         For Each url As JToken In If(document("download"), New JArray())
             Download_URL.Add(url.ToString())
         Next
@@ -38,7 +38,7 @@ Public Class Chech4Update
     ''' The update document: name, version, date, and the lists download and changelog. An empty
     ''' text gives an empty document.
     ''' </summary>
-    Friend Shared Function GetJIOSON(json As String) As Object
+    Friend Shared Function GetJson(json As String) As Object
         Return If(String.IsNullOrEmpty(json), New JObject(), JObject.Parse(json))
     End Function
 
