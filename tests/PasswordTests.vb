@@ -29,7 +29,7 @@ Public Class PasswordTests
         For Each word As String In New PronounceablePassword().Generate(20, 10)
             For i As Integer = 2 To word.Length - 1
                 Dim letters = word.Substring(i - 2, 3).Select(Function(c) PronounceablePassword.alphabet.IndexOf(c)).ToArray()
-                Assert.True(table.get_Renamed(letters(0), letters(1), letters(2)) > 0, word)
+                Assert.True(table.GetCount(letters(0), letters(1), letters(2)) > 0, word)
             Next
         Next
     End Sub

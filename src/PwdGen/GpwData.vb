@@ -23,12 +23,12 @@ Public Class GpwData
     End Get
   End Property
 
-  Public Overridable Sub set_Renamed(x1 As Integer, x2 As Integer, x3 As Integer, v As Short)
+  Public Overridable Sub SetCount(x1 As Integer, x2 As Integer, x3 As Integer, v As Short)
     m_sigma(0) += v - tris(x1)(x2)(x3)
     tris(x1)(x2)(x3) = v
   End Sub
 
-  Public Overridable Function get_Renamed(x1 As Integer, x2 As Integer, x3 As Integer) As Long
+  Public Overridable Function GetCount(x1 As Integer, x2 As Integer, x3 As Integer) As Long
     Return tris(x1)(x2)(x3)
   End Function
 

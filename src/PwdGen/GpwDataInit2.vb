@@ -1,10 +1,10 @@
 Namespace PwdGen
 Public Class GpwDataInit2
-  Public Shared Sub fill(xx As GpwData)
+  Public Shared Sub fill(data As GpwData)
     For c1 As Integer = 0 To tris2.Length - 1
       For c2 As Integer = 0 To 25
         For c3 As Integer = 0 To 25
-          xx.set_Renamed(c1 + 13, c2, c3, tris2(c1)(c2)(c3))
+          data.SetCount(c1 + 13, c2, c3, tris2(c1)(c2)(c3))
         Next
       Next
     Next

@@ -23,7 +23,7 @@ Public Class PronounceablePassword
         If password.Length = 0 Then
           Dim pick As Long = RandomBelow(m_gpwData.Sigma)
           For trigram As Integer = 0 To 26 * 26 * 26 - 1
-            pick -= m_gpwData.get_Renamed(trigram \ 676, trigram \ 26 Mod 26, trigram Mod 26)
+            pick -= m_gpwData.GetCount(trigram \ 676, trigram \ 26 Mod 26, trigram Mod 26)
             If pick < 0 Then
               password.Append(alphabet(trigram \ 676)).Append(alphabet(trigram \ 26 Mod 26)).Append(alphabet(trigram Mod 26))
               Exit For
@@ -34,7 +34,7 @@ Public Class PronounceablePassword
           Dim c2 As Integer = alphabet.IndexOf(password(password.Length - 1))
           Dim total As Long = 0
           For c3 As Integer = 0 To 25
-            total += m_gpwData.get_Renamed(c1, c2, c3)
+            total += m_gpwData.GetCount(c1, c2, c3)
           Next
           If total = 0 Then
             password.Clear()
@@ -42,7 +42,7 @@ Public Class PronounceablePassword
           End If
           Dim pick As Long = RandomBelow(total)
           For c3 As Integer = 0 To 25
-            pick -= m_gpwData.get_Renamed(c1, c2, c3)
+            pick -= m_gpwData.GetCount(c1, c2, c3)
             If pick < 0 Then
               password.Append(alphabet(c3))
               Exit For
