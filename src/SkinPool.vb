@@ -45,21 +45,21 @@ Public Class SkinEventHandlers
     ''' <summary>
     ''' A menu opened.
     ''' </summary>
-    Public Shared Sub MDO(sender As Object, e As EventArgs)
+    Public Shared Sub DropDownOpened(sender As Object, e As EventArgs)
         MouseEnter(sender, e)
     End Sub
 
     ''' <summary>
     ''' A menu closed.
     ''' </summary>
-    Public Shared Sub MDC(sender As Object, e As EventArgs)
+    Public Shared Sub DropDownClosed(sender As Object, e As EventArgs)
         MouseLeave(sender, e)
     End Sub
 
     ''' <summary>
     ''' An item of a drop-down was clicked: it toggles its check mark.
     ''' </summary>
-    Public Shared Sub DDIC(sender As Object, e As ToolStripItemClickedEventArgs)
+    Public Shared Sub DropDownItemClicked(sender As Object, e As ToolStripItemClickedEventArgs)
         Dim item = TryCast(e.ClickedItem, ToolStripMenuItem)
         If item IsNot Nothing Then item.Checked = Not item.Checked
     End Sub

@@ -68,11 +68,11 @@ Public Class frmSettings
     Private Sub wSmSettings_Capion_Context_Menu_Always_SaveD_DropDownOpened(sender As Object, e As EventArgs)
         ' Opening and closing of the submenu both go to the shared skin handlers, so each open is
         ' paired with a close.
-        SkinEventHandlers.MDO(sender, e)
+        SkinEventHandlers.DropDownOpened(sender, e)
     End Sub
 
     Private Sub wSmSettings_Capion_Context_Menu_Always_SaveD_DropDownClosed(sender As Object, e As EventArgs)
-        SkinEventHandlers.MDC(sender, e)
+        SkinEventHandlers.DropDownClosed(sender, e)
     End Sub
 
     Private Sub ContextMenu_Click(ByVal e As Object, ByVal m As EventArgs)
@@ -184,7 +184,7 @@ Public Class frmSettings
     End Sub
     Private Sub wSmSettings_Capion_Context_Menu_Always_SaveD_DropDownItemClicked(e As Object, m As ToolStripItemClickedEventArgs)
         ' Item clicks in the submenu are handled by the shared skin code, not by this form.
-        SkinEventHandlers.DDIC(e, m)
+        SkinEventHandlers.DropDownItemClicked(e, m)
     End Sub
 
     Private Sub CaptionContextMenu_Opening(ByVal e As Object, ByVal m As CancelEventArgs)
