@@ -1,4 +1,4 @@
-Imports System.ComponentModel, System.IO, Microsoft.VisualBasic.ApplicationServices.ApplicationBase, System.Environment, Microsoft.Win32, LogManager.LogTypes
+Imports System.ComponentModel, System.IO, Microsoft.VisualBasic.ApplicationServices.ApplicationBase, System.Environment, Microsoft.Win32, PassNGuard.LogManager.LogType
 Imports IWshRuntimeLibrary.WshShell, IWshRuntimeLibrary.IWshShortcut
 Imports System.Math, System.Threading, System.Windows.Media, System.Net
 Imports System.Security.Cryptography, System.Text, System.Text.RegularExpressions
