@@ -54,9 +54,9 @@ Public Class frmBackup
                 ' Mouse capture is released first so that Windows can take over the drag started
                 ' by the message below.
                 Capture = False
-                ' &HA1 is WM_NCLBUTTONDOWN and 2 is HTCAPTION, so Windows moves the form as if its
-                ' title bar were dragged.
-                WndProb.SendMessage(Handle, &HA1, 2, 0)
+                ' WM_NCLBUTTONDOWN on HTCAPTION makes Windows move the form as if its title bar
+                ' were dragged.
+                WndProb.SendMessage(Handle, WM_NCLBUTTONDOWN, HTCAPTION, 0)
             End If
         End If
     End Sub
@@ -89,9 +89,9 @@ Public Class frmBackup
 
             If SideVal IsNot Nothing OrElse (e IsNot Nothing AndAlso (e Is CaptionM OrElse e Is CaptionL OrElse e Is CaptionR OrElse e Is lblTitle OrElse e Is imgTitleIcon)) Then
                 WndProb.ReleaseCapture()
-                ' 161 is the same message as &HA1, with SideCode as the hit-test value. SideVal is
-                ' cleared afterwards so it is sent only once.
-                WndProb.SendMessage(SideVal, 161, SideCode, 0)
+                ' SideCode is the hit-test value sent with WM_NCLBUTTONDOWN. SideVal is cleared
+                ' afterwards so it is sent only once.
+                WndProb.SendMessage(SideVal, WM_NCLBUTTONDOWN, SideCode, 0)
                 SideVal = Nothing
             ElseIf m.Button = MouseButtons.None Then
                 Dim val As IntPtr = CalculateCorner(m.Location)
@@ -103,7 +103,7 @@ Public Class frmBackup
         Else
             If SideVal IsNot Nothing Then
                 WndProb.ReleaseCapture()
-                WndProb.SendMessage(SideVal, 161, SideCode, 0)
+                WndProb.SendMessage(SideVal, WM_NCLBUTTONDOWN, SideCode, 0)
                 SideVal = Nothing
             ElseIf m.Button = MouseButtons.None Then
                 Dim val As IntPtr = CalculateCorner(m.Location)
@@ -116,7 +116,7 @@ Public Class frmBackup
     Private Sub frmBackup_MouseUp(e As Object, m As MouseEventArgs) Handles Me.MouseUp
         If SideVal IsNot Nothing Then
             WndProb.ReleaseCapture()
-            WndProb.SendMessage(SideVal, 161, SideCode, 0)
+            WndProb.SendMessage(SideVal, WM_NCLBUTTONDOWN, SideCode, 0)
             SideVal = Nothing
         End If
 

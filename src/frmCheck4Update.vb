@@ -133,11 +133,11 @@ Public Class frmCheck4Update
     ''' box or the icon.
     ''' </summary>
     Private Sub frmCheck4Update_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown, lblBody.MouseDown, lblIcon.MouseDown
-        NativeMethods.DefWndProc(Handle, &HA1, 2, 0)
+        NativeMethods.DefWndProc(Handle, WM_NCLBUTTONDOWN, HTCAPTION, 0)
     End Sub
 
     Private Sub frmCheck4Update_MouseUp(sender As Object, e As MouseEventArgs) Handles Me.MouseUp, lblBody.MouseUp, lblIcon.MouseUp
-        NativeMethods.DefWndProc(Handle, &HA2, 2, 0)
+        NativeMethods.DefWndProc(Handle, &HA2, HTCAPTION, 0)
     End Sub
 
     Private Sub frmCheck4Update_Click(sender As Object, e As EventArgs) Handles Me.Click, lblBody.Click, lblIcon.Click
