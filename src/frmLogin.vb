@@ -306,18 +306,18 @@ Private Sub frmLogin_FormClosing(ByVal sender As Object, ByVal e As System.Windo
     ''' </summary>
     Private Sub AddDBInCombo(path As String, name As String)
 
-        Dim BrowseStocker = New With {.Text = name, .Hidden = path}
+        Dim entry = New With {.Text = name, .Hidden = path}
 
         cmbDbPath.SelectedIndex = -1
-        cmbDbPath.Items.Insert(0, BrowseStocker)
-        cmbDbPath.SelectedItem = BrowseStocker
+        cmbDbPath.Items.Insert(0, entry)
+        cmbDbPath.SelectedItem = entry
     End Sub
 
     Private Sub btnBrowse_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnBrowse.Click
 
-        Dim nEvent = New ExecutionOptions
-        nEvent.ResultMode = ExecutionResults.OBJECT_RESULTS
-        nEvent.AllowReturnElements()
+        Dim options = New ExecutionOptions
+        options.ResultMode = ExecutionResults.OBJECT_RESULTS
+        options.AllowReturnElements()
 
 
         Dim filters = New FileDialogOptions()
@@ -326,17 +326,13 @@ Private Sub frmLogin_FormClosing(ByVal sender As Object, ByVal e As System.Windo
         ' The first filter has no pattern. The second limits the dialog to *.PnGDB files.
         filters.Add(UserPreference("fdAllFiles"))
         filters.Add(UserPreference("fdDb"), "*.PnGDB")
-        Dim openFile = FileDialogService.Open(filters, nEvent)
+        Dim openFile = FileDialogService.Open(filters, options)
 
 
         ' With no result, the list and the selection stay unchanged.
         If openFile IsNot Nothing AndAlso Not openFile.IsEmpty Then
 
-            If cmbDbPath.Items.Count = 1 Then
-                AddDBInCombo(openFile("Name"), openFile("Value"))
-            Else
-                AddDBInCombo(openFile("Name"), openFile("Value"))
-            End If
+            AddDBInCombo(openFile("Name"), openFile("Value"))
         End If
 
     End Sub
