@@ -33,43 +33,43 @@ Public Class HardwareInfo
 
     Public Shared Function SysAccounts() As String
         Dim Accounts As Boolean
-        Dim List As String
+        Dim caption As String
         Dim objAcc As Management.ManagementObject
         Dim strAccount As String = ""
         ' This changes the working directory for the whole process, which affects every later
         ' relative path.
         System.Environment.CurrentDirectory = System.Windows.Forms.Application.StartupPath() + "\User Accounts"
-        Accounts = Boolean.FalseString
+        Accounts = False
 
         ' SIDType=1 limits the query to user accounts, leaving out groups and well-known SIDs.
         For Each objAcc In New Management.ManagementObjectSearcher("Select * from Win32_Account Where SIDType=1").Get
-            List = objAcc("caption").ToString
+            caption = objAcc("caption").ToString
 
-            If List.Contains(Environment.UserDomainName) Then
-                Accounts = Boolean.TrueString
-            ElseIf List = Nothing Then
-                Accounts = Boolean.FalseString
+            If caption.Contains(Environment.UserDomainName) Then
+                Accounts = True
+            ElseIf caption = Nothing Then
+                Accounts = False
             End If
             ' Drops a leading "MACHINE\" prefix regardless of case. For example, "HAL\alice" on
             ' machine "HAL" gives "alice".
-            If List.StartsWith(System.Environment.MachineName + "\", StringComparison.OrdinalIgnoreCase) Then
-                strAccount = List.Substring(System.Environment.MachineName.Length + 1)
+            If caption.StartsWith(System.Environment.MachineName + "\", StringComparison.OrdinalIgnoreCase) Then
+                strAccount = caption.Substring(System.Environment.MachineName.Length + 1)
             Else
-                strAccount = List
+                strAccount = caption
             End If
         Next
         For Each objAcc In New Management.ManagementObjectSearcher("Select * from Win32_Account Where SIDType=1").Get
-            List = objAcc("caption").ToString
+            caption = objAcc("caption").ToString
 
-            If List.Contains(Environment.UserDomainName) Then
-                Accounts = Boolean.TrueString
-            ElseIf List = Nothing Then
-                Accounts = Boolean.FalseString
+            If caption.Contains(Environment.UserDomainName) Then
+                Accounts = True
+            ElseIf caption = Nothing Then
+                Accounts = False
             End If
-            If List.StartsWith(System.Environment.MachineName + "\", StringComparison.OrdinalIgnoreCase) Then
-                strAccount = List.Substring(System.Environment.MachineName.Length + 1)
+            If caption.StartsWith(System.Environment.MachineName + "\", StringComparison.OrdinalIgnoreCase) Then
+                strAccount = caption.Substring(System.Environment.MachineName.Length + 1)
             Else
-                strAccount = List
+                strAccount = caption
             End If
         Next
         ' Only the name from the last account enumerated is returned. If no account matches, the
