@@ -183,8 +183,8 @@ Public Class frmDonate
         ' Settings are only rewritten when an entry for this form name already exists; none is
         ' created here.
         If ProgramSettings.Settings.HasKey(Me.Name) Then
-            Dim temps = ScreenExtensions.GetBounds(Me)
-            mStoredSize = New Size(temps.Width, temps.Height)
+            Dim bounds = ScreenExtensions.GetBounds(Me)
+            mStoredSize = bounds.Size
             ProgramSettings.Settings.Store(Me.Name, True, mStoredSize, Me.Left, Me.Top, False, 0, 0, 0)
             ProgramSettings.Settings.Save()
             formState = Me.WindowState
@@ -216,17 +216,17 @@ Public Class frmDonate
         MyBase.OnFormClosing(e)
         If Not IsOnClosingFired Then
             If ProgramSettings.Settings.HasKey(Me.Name) Then
-                Dim temps = ScreenExtensions.GetBounds(Me)
-                mStoredSize = New Size(temps.Width, temps.Height)
+                Dim bounds = ScreenExtensions.GetBounds(Me)
+                mStoredSize = bounds.Size
                 ProgramSettings.Settings.Store(Me.Name, True, mStoredSize, Me.Left, Me.Top, False, 0, 0, 0)
                 ProgramSettings.Settings.Save()
                 formState = Me.WindowState
             End If
             If ProgramSettings.Settings.HasKey(Me.Name & "Properties") Then
                 Dim k As String = Me.Name & "Properties"
-                Dim f2Records = ProgramSettings.Settings.GetAllRecords(Of KeyValuePair(Of String, ProgramSettings.StoreFormProperties))() _
+                Dim record = ProgramSettings.Settings.GetAllRecords(Of KeyValuePair(Of String, ProgramSettings.StoreFormProperties))() _
                 .FirstOrDefault(Function(Kvp) Kvp.Key = k).Value
-                ProgramSettings.Settings.Store(Me.Name & "Properties", f2Records.IsDefault, f2Records.MysArr_CB.ToArray, f2Records.MysArr_TB.ToArray)
+                ProgramSettings.Settings.Store(Me.Name & "Properties", record.IsDefault, record.MysArr_CB.ToArray, record.MysArr_TB.ToArray)
             End If
         End If
         ' The flag is set even if a handler cancelled the close, so a later close attempt skips

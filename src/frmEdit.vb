@@ -105,8 +105,7 @@ Public Class frmEdit
         ' removes two. With everything hidden the count is 4 - 1 - 1 - 1 - 2 = -1, and no menu is
         ' shown.
         Dim VisibleCount As Integer = 4
-        Dim MW As New Drawing.Point(Me.Location.X, Me.Location.Y)
-        Dim SI As ScreenInfo = GetCurrentMonitorInfo(MW)
+        Dim SI As ScreenInfo = GetCurrentMonitorInfo(Me.Location)
 
         If SHOWDEFAULTLOCATIONBOX = False Then
             mnuDefaultLocation.Visible = False
@@ -296,8 +295,7 @@ Public Class frmEdit
     End Sub
 
     Private Sub DefaultLocation(e As Object, m As EventArgs) Handles btnDefaultLocation.Click
-        Dim MW As New Drawing.Point(Me.Location.X, Me.Location.Y)
-        Dim SI As ScreenInfo = GetCurrentMonitorInfo(MW)
+        Dim SI As ScreenInfo = GetCurrentMonitorInfo(Me.Location)
 
         ReleaseCapture()
         ' Centres the window horizontally and puts its top one caption height above the work-area
