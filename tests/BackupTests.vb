@@ -1,6 +1,6 @@
 Public Class BackupTests
     ''' <summary>
-    ''' J5: the backup window opens (OnShown does not hang), RenewSkin paints its frame, and its
+    ''' The backup window opens (OnShown does not hang), RenewSkin paints its frame, and its
     ''' caption buttons work; default location takes the main window's size and place.
     ''' </summary>
     <Fact>

@@ -2,7 +2,7 @@ Imports System.ComponentModel
 
 Public Class DonateTests
     ''' <summary>
-    ''' J7: the Bitcoin links hand their shipped page to the system. Mono has no working shell
+    ''' The Bitcoin links hand their shipped page to the system. Mono has no working shell
     ''' handler here, so the hand-over ends in Win32Exception; the page it names is shipped.
     ''' </summary>
     <Fact>

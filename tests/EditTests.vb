@@ -1,6 +1,6 @@
 Public Class EditTests
     ''' <summary>
-    ''' J4: the fields lie above the container; the caption menu replays the caption buttons; the caption is sized from the system
+    ''' The fields lie above the container; the caption menu replays the caption buttons; the caption is sized from the system
     ''' metrics the user32 stand-in reports (border 1, caption 23, edge 2).
     ''' </summary>
     <Fact>

@@ -2,7 +2,7 @@ Imports System.Net.NetworkInformation
 
 Public Class HardwareTests
     ''' <summary>
-    ''' J16: HardwareInfo answers with this machine's own facts, read here from the machine itself.
+    ''' HardwareInfo answers with this machine's own facts, read here from the machine itself.
     ''' </summary>
     <Fact>
     Public Sub HardwareInfoReportsThisMachine()

@@ -4,7 +4,7 @@ Public Class LoginTests
     End Function
 
     ''' <summary>
-    ''' J2: Browse offers the two filters, and each chosen file goes on top of the DB path list,
+    ''' Browse offers the two filters, and each chosen file goes on top of the DB path list,
     ''' selected and shown by its name.
     ''' </summary>
     <Fact>

@@ -2,7 +2,7 @@ Imports PassNGuard.Utilities
 
 Public Class MainTests
     ''' <summary>
-    ''' J3: each side link highlights itself alone (Auto-update leaves all four light), selects its
+    ''' Each side link highlights itself alone (Auto-update leaves all four light), selects its
     ''' tab, and shows its description and help text with no raw tokens; the help link is on the
     ''' top bar, or in the description for Manage Records.
     ''' </summary>

@@ -7,7 +7,7 @@ Public Class NativeTests
     End Function
 
     ''' <summary>
-    ''' J14: the key is registered, HotKeyPressed comes only for a WM_HOTKEY with its own ID, a key
+    ''' The key is registered, HotKeyPressed comes only for a WM_HOTKEY with its own ID, a key
     ''' already taken is refused, and Dispose frees it.
     ''' </summary>
     <Fact>
@@ -29,7 +29,7 @@ Public Class NativeTests
     End Sub
 
     ''' <summary>
-    ''' J15: prohibiting imaging sets the window's display affinity; allowing it clears it.
+    ''' Prohibiting imaging sets the window's display affinity; allowing it clears it.
     ''' </summary>
     <Fact>
     Public Sub ProhibitImagingSetsAndClearsTheDisplayAffinity()

@@ -2,7 +2,7 @@ Imports PassNGuard.PwdGen
 
 Public Class PasswordTests
     ''' <summary>
-    ''' J11: count lower-case passwords of the asked length; two calls differ.
+    ''' Count lower-case passwords of the asked length; two calls differ.
     ''' </summary>
     <Fact>
     Public Sub GenerateGivesTheAskedNumberOfLowerCaseWords()

@@ -1,6 +1,6 @@
 Public Class SettingsTests
     ''' <summary>
-    ''' J12: every setting keeps what is set, Save writes them and Load reads them back.
+    ''' Every setting keeps what is set, Save writes them and Load reads them back.
     ''' </summary>
     <Fact>
     Public Sub SavedSettingsLoadBack()
@@ -50,7 +50,7 @@ Public Class SettingsTests
     End Sub
 
     ''' <summary>
-    ''' J13: an entry goes to ProgramLog.txt beside the program as "type(source): text"; entries
+    ''' An entry goes to ProgramLog.txt beside the program as "type(source): text"; entries
     ''' written close together all arrive.
     ''' </summary>
     <Fact>

@@ -16,7 +16,7 @@ Public Class SkinTests
     End Function
 
     ''' <summary>
-    ''' J17: a skin made from a folder of images is valid, reports its version, and applying it
+    ''' A skin made from a folder of images is valid, reports its version, and applying it
     ''' (by setting SkinName) fills SkinManager; SkinPool then puts it on the settings window.
     ''' </summary>
     <Fact>

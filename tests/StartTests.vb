@@ -2,7 +2,7 @@
 
 Public Class StartTests
     ''' <summary>
-    ''' J1: the program's own entry point, with no argument, opens the login window first.
+    ''' The program's own entry point, with no argument, opens the login window first.
     ''' </summary>
     <Fact>
     Public Sub StartOpensTheLoginWindow()

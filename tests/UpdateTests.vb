@@ -2,8 +2,8 @@ Imports System.ComponentModel
 Imports System.Net.Sockets
 
 ''' <summary>
-''' J6 against the update-server stand-in (stubs/update_server.py), started by each test on a free
-''' port of this machine.
+''' The update check against the update-server stand-in (stubs/update_server.py), started by each
+''' test on a free port of this machine.
 ''' </summary>
 Public Class UpdateTests
     Private Shared Function FreePort() As Integer

@@ -1,6 +1,6 @@
 Public Class WindowsTests
     ''' <summary>
-    ''' J8: the message box opens with the controls its code uses; its caption menu's Close closes it.
+    ''' The message box opens with the controls its code uses; its caption menu's Close closes it.
     ''' </summary>
     <Fact>
     Public Sub MessageBoxOpensWithItsControls()
@@ -16,7 +16,7 @@ Public Class WindowsTests
     End Sub
 
     ''' <summary>
-    ''' J8: the settings window opens; RenewSkin puts the skin's colours on its keypad, and the
+    ''' The settings window opens; RenewSkin puts the skin's colours on its keypad, and the
     ''' caption pieces take the hover colour while the pointer is over them; closing disposes its
     ''' components.
     ''' </summary>
@@ -38,7 +38,7 @@ Public Class WindowsTests
     End Sub
 
     ''' <summary>
-    ''' J9: the search window opens with its advanced-find panel.
+    ''' The search window opens with its advanced-find panel.
     ''' </summary>
     <Fact>
     Public Sub SearchWindowOpensWithItsAdvancedFindPanel()
