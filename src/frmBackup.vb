@@ -2,7 +2,7 @@ Imports PassNGuard.Library
 
 Public Class frmBackup
 
-    Private Sub ChangeFormThemeToolStripMenuItem_Click(e As Object, m As EventArgs)
+    Private Sub ChangeFormThemeToolStripMenuItem_Click(sender As Object, e As EventArgs)
 
     End Sub
 
@@ -47,10 +47,10 @@ Public Class frmBackup
     ''' Dragging starts only on a single left click whose X, relative to the clicked control, lies
     ''' strictly between 5% and 95% of the form width. At 668 px wide that is 33.4 to 634.6.
     ''' </summary>
-    Private Sub frmBackup_MouseDown(e As Object, m As MouseEventArgs) Handles Me.MouseDown, CaptionM.MouseDown, CaptionL.MouseDown, CaptionR.MouseDown
-        If Me.CAN_MOVE AndAlso m.Clicks = 1 AndAlso m.Button = MouseButtons.Left Then
-            If Width * 0.95 > m.X AndAlso Width * 0.05 < m.X Then
-                Controls.Contains(CType(e, Control))
+    Private Sub frmBackup_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown, CaptionM.MouseDown, CaptionL.MouseDown, CaptionR.MouseDown
+        If Me.CAN_MOVE AndAlso e.Clicks = 1 AndAlso e.Button = MouseButtons.Left Then
+            If Width * 0.95 > e.X AndAlso Width * 0.05 < e.X Then
+                Controls.Contains(CType(sender, Control))
                 ' Mouse capture is released first so that Windows can take over the drag started
                 ' by the message below.
                 Capture = False
@@ -61,22 +61,22 @@ Public Class frmBackup
         End If
     End Sub
 
-    Private Sub frmBackup_MouseDoubleClick(e As Object, m As MouseEventArgs)
+    Private Sub frmBackup_MouseDoubleClick(sender As Object, e As MouseEventArgs)
 
     End Sub
-    Private Sub btnClose_Click(e As Object, m As EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
         Close()
     End Sub
-    Private Sub btnMinimize_Click(e As Object, m As EventArgs) Handles btnMinimize.Click
+    Private Sub btnMinimize_Click(sender As Object, e As EventArgs) Handles btnMinimize.Click
         WindowState = FormWindowState.Minimized
     End Sub
-    Private Sub btnMaximize_Click(e As Object, m As EventArgs) Handles btnMaximize.Click
+    Private Sub btnMaximize_Click(sender As Object, e As EventArgs) Handles btnMaximize.Click
         ' The toggle reads WindowStateShown rather than the live WindowState, so that field must
         ' match what is on screen.
         WindowState = If(WindowStateShown = FormWindowState.Normal, FormWindowState.Maximized, FormWindowState.Normal)
     End Sub
 
-    Private Sub btnDefaultLocation_Click(e As Object, m As EventArgs) Handles btnDefaultLocation.Click
+    Private Sub btnDefaultLocation_Click(sender As Object, e As EventArgs) Handles btnDefaultLocation.Click
         ' If the main form is smaller than MinimumSize, 668 x 388, the size is clamped to that
         ' minimum.
         Me.Size = frmMain.Size
@@ -84,17 +84,17 @@ Public Class frmBackup
 
     End Sub
 
-    Private Sub frmBackup_MouseMove(e As Object, m As MouseEventArgs) Handles Me.MouseMove
+    Private Sub frmBackup_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
         If Not IsResizeEnd AndAlso Me.CAN_RESIZE AndAlso Me.CanResize Then
 
-            If SideVal IsNot Nothing OrElse (e IsNot Nothing AndAlso (e Is CaptionM OrElse e Is CaptionL OrElse e Is CaptionR OrElse e Is lblTitle OrElse e Is imgTitleIcon)) Then
+            If SideVal IsNot Nothing OrElse (sender IsNot Nothing AndAlso (sender Is CaptionM OrElse sender Is CaptionL OrElse sender Is CaptionR OrElse sender Is lblTitle OrElse sender Is imgTitleIcon)) Then
                 WndProb.ReleaseCapture()
                 ' SideCode is the hit-test value sent with WM_NCLBUTTONDOWN. SideVal is cleared
                 ' afterwards so it is sent only once.
                 WndProb.SendMessage(SideVal, WM_NCLBUTTONDOWN, SideCode, 0)
                 SideVal = Nothing
-            ElseIf m.Button = MouseButtons.None Then
-                Dim val As IntPtr = CalculateCorner(m.Location)
+            ElseIf e.Button = MouseButtons.None Then
+                Dim val As IntPtr = CalculateCorner(e.Location)
                 Dim cur As Cursor = CalculateCursor(val)
                 ' The cursor is assigned only when it differs, so repeated moves do not reset it.
                 If Cursor.Current IsNot cur Then _
@@ -105,15 +105,15 @@ Public Class frmBackup
                 WndProb.ReleaseCapture()
                 WndProb.SendMessage(SideVal, WM_NCLBUTTONDOWN, SideCode, 0)
                 SideVal = Nothing
-            ElseIf m.Button = MouseButtons.None Then
-                Dim val As IntPtr = CalculateCorner(m.Location)
+            ElseIf e.Button = MouseButtons.None Then
+                Dim val As IntPtr = CalculateCorner(e.Location)
                 Dim cur As Cursor = CalculateCursor(val)
                 If Cursor.Current IsNot cur Then _
                        Cursor.Current = CalculateCursor(val)
             End If
         End If
     End Sub
-    Private Sub frmBackup_MouseUp(e As Object, m As MouseEventArgs) Handles Me.MouseUp
+    Private Sub frmBackup_MouseUp(sender As Object, e As MouseEventArgs) Handles Me.MouseUp
         If SideVal IsNot Nothing Then
             WndProb.ReleaseCapture()
             WndProb.SendMessage(SideVal, WM_NCLBUTTONDOWN, SideCode, 0)
@@ -251,7 +251,7 @@ Public Class frmBackup
         End Select
     End Function
 
-    Private Sub ContextMenuStrip1_ItemClicked(e As Object, m As ToolStripItemClickedEventArgs)
+    Private Sub ContextMenuStrip1_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs)
 
 
 
@@ -259,13 +259,13 @@ Public Class frmBackup
     End Sub
 
 
-    Private Sub ContextMenuStrip1_Closing(e As Object, m As ComponentModel.CancelEventArgs)
+    Private Sub ContextMenuStrip1_Closing(sender As Object, e As ComponentModel.CancelEventArgs)
 
         ' The cast assumes this handler is attached only to a drop-down's Closing event. Clicking
         ' an item keeps the menu open; any other close reason still closes it.
-        If CType(m, ToolStripDropDownClosingEventArgs).CloseReason = ToolStripDropDownCloseReason.ItemClicked Then
+        If CType(e, ToolStripDropDownClosingEventArgs).CloseReason = ToolStripDropDownCloseReason.ItemClicked Then
 
-            m.Cancel = True
+            e.Cancel = True
 
         End If
 

@@ -9,14 +9,14 @@ Public Class frmDonate
     Public IsFadeAnimationRunning As Boolean
     Public IsOnClosingFired As Boolean
 
-    Public Event WindowStateChange(e As FormWindowState)
+    Public Event WindowStateChange(State As FormWindowState)
     ''' <summary>
     ''' Only the return to Normal is handled. The maximize icon is restored, then each direct child
     ''' of MainContainer is redrawn, and for panels such as CaptionM their children are redrawn
     ''' instead. DoEvents between redraws lets queued messages run.
     ''' </summary>
-    Private Sub frmDonate_WindowStateChange(e As FormWindowState) Handles Me.WindowStateChange
-        If e = FormWindowState.Normal Then
+    Private Sub frmDonate_WindowStateChange(State As FormWindowState) Handles Me.WindowStateChange
+        If State = FormWindowState.Normal Then
             btnMaximize.BackColor = Color.Transparent
             btnMaximize.Image = My.Resources.ic_box_max_black
             For Each ctrl In MainContainer.Controls
@@ -120,14 +120,14 @@ Public Class frmDonate
         End Set
     End Property
 
-    Private Sub frmDonate_MouseDown(ByVal e As Object, ByVal m As System.Windows.Forms.MouseEventArgs) Handles BorderBL.MouseDown, BorderBR.MouseDown, BorderRM.MouseDown, BorderLM.MouseDown, BorderBM.MouseDown, CaptionM.MouseDown, lblTitle.MouseDown, CaptionL.MouseDown, CaptionR.MouseDown, MainContainer.MouseDown
+    Private Sub frmDonate_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BorderBL.MouseDown, BorderBR.MouseDown, BorderRM.MouseDown, BorderLM.MouseDown, BorderBM.MouseDown, CaptionM.MouseDown, lblTitle.MouseDown, CaptionL.MouseDown, CaptionR.MouseDown, MainContainer.MouseDown
         ' And binds tighter than Or, so this reads as (left button on CaptionL) or (left button on
         ' CaptionR); those two only set capimgRes and never start a resize. Any other wired
         ' control starts a resize only on a left press while CAN_RESIZE is true.
-        If m.Button = MouseButtons.Left And e Is CaptionL Or m.Button = MouseButtons.Left And e Is CaptionR Then
+        If e.Button = MouseButtons.Left And sender Is CaptionL Or e.Button = MouseButtons.Left And sender Is CaptionR Then
             capimgRes = True
-        ElseIf m.Button = MouseButtons.Left And CAN_RESIZE Then
-            FishForCorners.BeginResizeForm(Me.Handle, e, m)
+        ElseIf e.Button = MouseButtons.Left And CAN_RESIZE Then
+            FishForCorners.BeginResizeForm(Me.Handle, sender, e)
         End If
     End Sub
 
@@ -136,27 +136,27 @@ Public Class frmDonate
     ''' press on them runs both handlers. MainContainer is only wired there, so pressing on the
     ''' content area never starts a move.
     ''' </summary>
-    Private Sub CaptionM_MouseDown(ByVal e As Object, ByVal m As System.Windows.Forms.MouseEventArgs) Handles CaptionM.MouseDown, lblTitle.MouseDown, CaptionL.MouseDown, CaptionR.MouseDown
-        If System.Windows.Forms.MouseButtons.Left = m.Button And CAN_MOVE Then
+    Private Sub CaptionM_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CaptionM.MouseDown, lblTitle.MouseDown, CaptionL.MouseDown, CaptionR.MouseDown
+        If System.Windows.Forms.MouseButtons.Left = e.Button And CAN_MOVE Then
             FishForForm.BeginMove(Me.Handle)
         End If
     End Sub
 
-    Private Sub CaptionM_MouseMove(ByVal e As Object, ByVal m As System.Windows.Forms.MouseEventArgs) Handles CaptionM.MouseMove, lblTitle.MouseMove, CaptionL.MouseMove, CaptionR.MouseMove, imgTitleIcon.MouseMove, MainContainer.MouseMove
+    Private Sub CaptionM_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CaptionM.MouseMove, lblTitle.MouseMove, CaptionL.MouseMove, CaptionR.MouseMove, imgTitleIcon.MouseMove, MainContainer.MouseMove
         Cursor = Cursors.Default
         ' Moving over CaptionR clears capimgRes as well as resetting the cursor.
-        If CaptionR Is e Then capimgRes = False
+        If CaptionR Is sender Then capimgRes = False
     End Sub
 
-    Private Sub btnMinimize_Click(ByVal e As Object, ByVal m As System.EventArgs) Handles btnMinimize.Click
+    Private Sub btnMinimize_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnMinimize.Click
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
-    Private Sub btnClose_Click(ByVal e As Object, ByVal m As System.EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
 
-    Private Sub btnMaximize_Click(ByVal e As Object, ByVal m As System.EventArgs) Handles btnMaximize.Click
+    Private Sub btnMaximize_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnMaximize.Click
         ' A minimized form falls through and nothing happens. The event is raised after
         ' WindowState is assigned, so handlers see the new state.
         Select Case WindowState
@@ -169,11 +169,11 @@ Public Class frmDonate
         End Select
     End Sub
 
-    Private Sub CaptionM_MouseUp(ByVal e As Object, ByVal m As System.Windows.Forms.MouseEventArgs) Handles CaptionM.MouseUp, lblTitle.MouseUp, CaptionL.MouseUp, CaptionR.MouseUp, MainContainer.MouseUp
+    Private Sub CaptionM_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CaptionM.MouseUp, lblTitle.MouseUp, CaptionL.MouseUp, CaptionR.MouseUp, MainContainer.MouseUp
         capimgRes = False
     End Sub
 
-    Private Sub btnDefaultLocation_Click(ByVal e As Object, ByVal m As System.EventArgs) Handles btnDefaultLocation.Click
+    Private Sub btnDefaultLocation_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDefaultLocation.Click
         ' Only the position changes here; it reaches the settings at the next resize end or on
         ' closing.
         CenterToScreen()
@@ -246,10 +246,10 @@ Public Class frmDonate
 
     End Sub
 
-    Private Sub Tbr001_ItemClicked(ByVal e As Object, ByVal m As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub Tbr001_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
     End Sub
 
-    Private Sub CaptionContextMenu_Opening(ByVal e As Object, ByVal m As System.ComponentModel.CancelEventArgs) Handles CaptionContextMenu.Opening
+    Private Sub CaptionContextMenu_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles CaptionContextMenu.Opening
     End Sub
 
     Private Sub MenuDock(ByVal e As Boolean)
@@ -270,23 +270,23 @@ Public Class frmDonate
     Private Sub FarewellAnimation()
     End Sub
 
-    Private Sub progProgress_ValueChanged(e As Object, m As EventArgs)
+    Private Sub progProgress_ValueChanged(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub frmDonate_Load(e As Object, m As EventArgs) Handles Me.Load
+    Private Sub frmDonate_Load(sender As Object, e As EventArgs) Handles Me.Load
     End Sub
 
-    Private Sub lnkBitcoin_LinkClicked(e As Object, m As LinkLabelLinkClickedEventArgs) Handles lnkBitcoin.LinkClicked
+    Private Sub lnkBitcoin_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkBitcoin.LinkClicked
         Dim AppPath As String = Application.StartupPath
         ' Marking the link visited changes its colour. lnkBitcoinGetStarted handles Click rather
         ' than LinkClicked and never does this.
-        m.Link.Visited = True
+        e.Link.Visited = True
         ' The page path is relative to the executable folder, and Process.Start opens it with the
         ' handler registered for .html files.
         System.Diagnostics.Process.Start(AppPath & "\www\what-is-bitcoin.html")
     End Sub
 
-    Private Sub lnkBitcoinGetStarted_Click(e As Object, m As EventArgs) Handles lnkBitcoinGetStarted.Click
+    Private Sub lnkBitcoinGetStarted_Click(sender As Object, e As EventArgs) Handles lnkBitcoinGetStarted.Click
         Dim AppPath As String = Application.StartupPath
         System.Diagnostics.Process.Start(AppPath & "\www\get-bitcoin.html")
     End Sub

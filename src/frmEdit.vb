@@ -64,7 +64,7 @@ Public Class frmEdit
         End Set
     End Property
 
-    Private Sub Caption_MouseDown(e As Object, m As MouseEventArgs) Handles CaptionM.MouseDown, lblTitle.MouseDown
+    Private Sub Caption_MouseDown(sender As Object, e As MouseEventArgs) Handles CaptionM.MouseDown, lblTitle.MouseDown
         ' &HF012 sent as WM_SYSCOMMAND starts the system move loop as if the caption were dragged.
         ' ReleaseCapture comes first because the pressed control still holds the mouse capture.
         Dim wParam As IntPtr = New IntPtr(&HF012)
@@ -72,11 +72,11 @@ Public Class frmEdit
         SendMessage(Me.Handle, WM_SYSCOMMAND, wParam, IntPtr.Zero)
     End Sub
 
-    Private Sub Border_MouseDown(e As Object, m As MouseEventArgs)
+    Private Sub Border_MouseDown(sender As Object, e As MouseEventArgs)
         Dim wParam As IntPtr
         ' The sender must be a PictureBox whose Name parses as an sBorder member. Any other sender
         ' makes the cast or Enum.Parse throw.
-        Select Case CType([Enum].Parse(GetType(sBorder), CType(e, PictureBox).Name), sBorder)
+        Select Case CType([Enum].Parse(GetType(sBorder), CType(sender, PictureBox).Name), sBorder)
             Case sBorder.CaptionM, sBorder.RM, sBorder.LM : Return
             Case sBorder.TL : wParam = New IntPtr(&HF013)
             Case sBorder.TM : wParam = New IntPtr(&HF012)
@@ -90,17 +90,17 @@ Public Class frmEdit
         SendMessage(Me.Handle, WM_SYSCOMMAND, wParam, IntPtr.Zero)
     End Sub
 
-    Private Sub DoUpdate(e As Object, m As EventArgs)
+    Private Sub DoUpdate(sender As Object, e As EventArgs)
         UpdateCapitions()
     End Sub
 
-    Private Sub DoDoubleClick(e As Object, m As EventArgs) Handles CaptionM.DoubleClick, lblTitle.DoubleClick
+    Private Sub DoDoubleClick(sender As Object, e As EventArgs) Handles CaptionM.DoubleClick, lblTitle.DoubleClick
         If CAN_MAXIMIZE Then
             SetMaximize()
         End If
     End Sub
 
-    Private Sub ShowMenu(e As Object, m As EventArgs) Handles imgTitleIcon.Click
+    Private Sub ShowMenu(sender As Object, e As EventArgs) Handles imgTitleIcon.Click
         ' Counts the four command items. Hiding Close also hides the separator, so that step
         ' removes two. With everything hidden the count is 4 - 1 - 1 - 1 - 2 = -1, and no menu is
         ' shown.
@@ -146,9 +146,9 @@ Public Class frmEdit
     ''' Items are matched by their Name string, so renaming a menu item silently disconnects it.
     ''' Each match replays the click of the caption button with the same role.
     ''' </summary>
-    Private Sub CaptionContextMenu_ItemClicked(e As Object, m As ToolStripItemClickedEventArgs) Handles CaptionContextMenu.ItemClicked
-        If TypeOf m.ClickedItem Is ToolStripMenuItem Then
-            Select Case CType(m.ClickedItem, ToolStripMenuItem).Name
+    Private Sub CaptionContextMenu_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles CaptionContextMenu.ItemClicked
+        If TypeOf e.ClickedItem Is ToolStripMenuItem Then
+            Select Case CType(e.ClickedItem, ToolStripMenuItem).Name
                 Case "mnuDefaultLocation" : btnDefaultLocation.PerformClick()
                 Case "mnuMinimize" : btnMinimize.PerformClick()
                 Case "mnuMaximize" : btnMaximize.PerformClick()
@@ -157,7 +157,7 @@ Public Class frmEdit
         End If
     End Sub
 
-    Private Sub CaptionContextMenu_Closing(e As Object, m As ComponentModel.CancelEventArgs) Handles CaptionContextMenu.Closing
+    Private Sub CaptionContextMenu_Closing(sender As Object, e As ComponentModel.CancelEventArgs) Handles CaptionContextMenu.Closing
         'アクティベートイベントを有効にする
         m_hWinEventHook = SetWinEventHook(4, 4, Nothing, WinEventHandler, Process.GetCurrentProcess.Id, Nothing, 0)
     End Sub
@@ -264,21 +264,21 @@ Public Class frmEdit
         End If
     End Sub
 
-    Private Sub SetWindowState(e As FormWindowState)
-        Me.WindowState = e
-        If e <> FormWindowState.Minimized Then _RestoreWindowState = e
+    Private Sub SetWindowState(State As FormWindowState)
+        Me.WindowState = State
+        If State <> FormWindowState.Minimized Then _RestoreWindowState = State
         RaiseEvent WindowStateChange(Me.WindowState)
     End Sub
 
-    Private Overloads Sub Close(e As Object, m As EventArgs) Handles btnClose.Click
+    Private Overloads Sub Close(sender As Object, e As EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
 
-    Private Sub ShowMinimize(e As Object, m As EventArgs) Handles btnMinimize.Click
+    Private Sub ShowMinimize(sender As Object, e As EventArgs) Handles btnMinimize.Click
         SetWindowState(FormWindowState.Minimized)
     End Sub
 
-    Private Sub ShowMaximize(e As Object, m As EventArgs) Handles btnMaximize.Click
+    Private Sub ShowMaximize(sender As Object, e As EventArgs) Handles btnMaximize.Click
         If Me.WindowState = FormWindowState.Minimized Then
             SetWindowState(_RestoreWindowState)
         Else
@@ -294,7 +294,7 @@ Public Class frmEdit
         End If
     End Sub
 
-    Private Sub DefaultLocation(e As Object, m As EventArgs) Handles btnDefaultLocation.Click
+    Private Sub DefaultLocation(sender As Object, e As EventArgs) Handles btnDefaultLocation.Click
         Dim SI As ScreenInfo = GetCurrentMonitorInfo(Me.Location)
 
         ReleaseCapture()

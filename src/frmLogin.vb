@@ -216,25 +216,25 @@ Public Class frmLogin
 
 #Region "Controls"
 
-    Private Sub btnMaximize_MouseEnter(ByVal e As Object, ByVal m As EventArgs) Handles btnMaximize.MouseEnter
+    Private Sub btnMaximize_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles btnMaximize.MouseEnter
         If SHOWMAXBOX = True Then
             btnMaximize.Image = My.Resources.fscrn_btn_hevr
         End If
     End Sub
 
-    Private Sub btnMaximize_MouseLeave(ByVal e As Object, ByVal m As EventArgs) Handles btnMaximize.MouseLeave
+    Private Sub btnMaximize_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles btnMaximize.MouseLeave
         If SHOWMAXBOX = True Then
             btnMaximize.Image = My.Resources.fscrn_btn_out
         End If
     End Sub
 
-    Private Sub btnMinimize_Click(ByVal e As Object, ByVal m As EventArgs) Handles btnMinimize.Click
+    Private Sub btnMinimize_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnMinimize.Click
         If SHOWMINBOX = True Then
             Me.WindowState = FormWindowState.Minimized
         End If
     End Sub
 
-    Private Sub btnClose_Click(ByVal e As Object, ByVal m As EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClose.Click
         Select Case SHOWCLOSEBOX
             Case True
 
@@ -242,19 +242,19 @@ Public Class frmLogin
         End Select
     End Sub
 
-    Private Sub btnDefaultLocation_MouseEnter(ByVal e As Object, ByVal m As EventArgs) Handles btnDefaultLocation.MouseEnter
+    Private Sub btnDefaultLocation_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles btnDefaultLocation.MouseEnter
         If SHOWDEFAULTLOCATIONBOX = True Then
             btnDefaultLocation.Image = My.Resources.dfltXNY_btn_hevr
         End If
     End Sub
 
-    Private Sub btnDefaultLocation_MouseLeave(ByVal e As Object, ByVal m As EventArgs) Handles btnDefaultLocation.MouseLeave
+    Private Sub btnDefaultLocation_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles btnDefaultLocation.MouseLeave
         If SHOWDEFAULTLOCATIONBOX = True Then
             btnDefaultLocation.Image = My.Resources.dfltXNY_btn_out
         End If
     End Sub
 
-    Private Sub btnDefaultLocation_Click(ByVal e As Object, ByVal m As EventArgs) Handles btnDefaultLocation.Click
+    Private Sub btnDefaultLocation_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnDefaultLocation.Click
         If SHOWDEFAULTLOCATIONBOX = True Then
             btnDefaultLocation.Image = My.Resources.dfltXNY_btn_out
             ' This caps the size at the primary screen working area, even when the form sits on

@@ -39,26 +39,26 @@ Partial Public Class frmMsgBox
     Public Property SHOWDEFAULTLOCATIONBOX As Boolean = True
 
 
-    Private Sub MainContainer_MouseUp(e As Object, m As MouseEventArgs)
+    Private Sub MainContainer_MouseUp(sender As Object, e As MouseEventArgs)
 
 
     End Sub
-    Private Sub MainContainer_MouseDown(e As Object, m As MouseEventArgs)
+    Private Sub MainContainer_MouseDown(sender As Object, e As MouseEventArgs)
         ' Only the left button marks the form as moving. Other buttons leave movingForm unchanged.
-        If m.Button = MouseButtons.Left Then
+        If e.Button = MouseButtons.Left Then
             movingForm = "moving"
         End If
     End Sub
-    Private Sub ExitContextMenuItem_click(e As Object, m As EventArgs)
+    Private Sub ExitContextMenuItem_click(sender As Object, e As EventArgs)
         Close()
     End Sub
-    Private Sub MaximizeContextMenuItem_click(e As Object, m As EventArgs)
+    Private Sub MaximizeContextMenuItem_click(sender As Object, e As EventArgs)
         ' Maximize from the caption menu is ignored unless the border style is Sizable.
         If FormBorderStyle <> FormBorderStyle.Sizable Then
             Return
         End If
     End Sub
-    Private Sub MinimizeContextMenuItem_click(e As Object, m As EventArgs)
+    Private Sub MinimizeContextMenuItem_click(sender As Object, e As EventArgs)
         ' Minimizing goes through doMINIMIZE only when the minimize button sits in MainContainer.
         ' Otherwise the window state is set directly.
         If MainContainer.Contains(btnMinimize) Then
@@ -67,24 +67,24 @@ Partial Public Class frmMsgBox
             WindowState = FormWindowState.Minimized
         End If
     End Sub
-    Private Sub CaptionM_MouseDown(e As Object, m As MouseEventArgs)
+    Private Sub CaptionM_MouseDown(sender As Object, e As MouseEventArgs)
         ' While this flag is set, a press on the caption starts a resize instead of a move. The
         ' caption menu's Closing handler clears it.
         If canContextMenuSizing = True Then
             OnResizeBegin(EventArgs.Empty)
             Return
         End If
-        If m.Button = MouseButtons.Left Then
+        If e.Button = MouseButtons.Left Then
             movingForm = "moving"
         End If
     End Sub
 
-    Private Sub CaptionM_MouseMove(e As Object, m As MouseEventArgs)
+    Private Sub CaptionM_MouseMove(sender As Object, e As MouseEventArgs)
 
     End Sub
 
 
-    Private Sub CaptionM_Move(e As Object, m As EventArgs)
+    Private Sub CaptionM_Move(sender As Object, e As EventArgs)
 
     End Sub
 
@@ -135,11 +135,11 @@ Partial Public Class frmMsgBox
         End If
     End Sub
 
-    Private Sub CaptionContextMenu_ItemClicked(e As Object, m As ToolStripItemClickedEventArgs)
+    Private Sub CaptionContextMenu_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs)
 
     End Sub
 
-    Private Sub CaptionContextMenu_Closing(e As Object, m As System.ComponentModel.CancelEventArgs) Handles CaptionContextMenu.Closing
+    Private Sub CaptionContextMenu_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles CaptionContextMenu.Closing
         ' Clearing both flags here makes the next caption press count as a move again.
         contextMenuOn = False
         canContextMenuSizing = False

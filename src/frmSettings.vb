@@ -53,17 +53,17 @@ Public Class frmSettings
     ''' <summary>
     ''' declare event handler
     ''' </summary>
+    ''' <param name="sender"></param>
     ''' <param name="e"></param>
-    ''' <param name="m"></param>
     ''' <remarks></remarks>
-    Private Sub ContextMenu_MouseEnter(ByVal e As Object, ByVal m As MouseEventArgs)
+    Private Sub ContextMenu_MouseEnter(ByVal sender As Object, ByVal e As MouseEventArgs)
         ' Hover handling is passed to the shared skin handlers so every skinned form behaves
         ' alike.
-        SkinEventHandlers.MouseEnter(e, m)
+        SkinEventHandlers.MouseEnter(sender, e)
     End Sub
 
-    Private Sub ContextMenu_MouseLeave(ByVal e As Object, ByVal m As MouseEventArgs)
-        SkinEventHandlers.MouseLeave(e, m)
+    Private Sub ContextMenu_MouseLeave(ByVal sender As Object, ByVal e As MouseEventArgs)
+        SkinEventHandlers.MouseLeave(sender, e)
     End Sub
     Private Sub wSmSettings_Capion_Context_Menu_Always_SaveD_DropDownOpened(sender As Object, e As EventArgs)
         ' Opening and closing of the submenu both go to the shared skin handlers, so each open is
@@ -75,22 +75,22 @@ Public Class frmSettings
         SkinEventHandlers.DropDownClosed(sender, e)
     End Sub
 
-    Private Sub ContextMenu_Click(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub ContextMenu_Click(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 
     ''' <summary>
     ''' The left, middle and right caption pieces share one hover handler, so the whole title bar
     ''' reacts as a single strip when the pointer crosses between the pieces.
     ''' </summary>
-    Private Sub SmSettings_MouseEnter(ByVal e As Object, ByVal m As EventArgs) Handles CaptionR.MouseEnter, CaptionM.MouseEnter, CaptionL.MouseEnter
-        SkinEventHandlers.MouseEnter(e, m)
+    Private Sub SmSettings_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles CaptionR.MouseEnter, CaptionM.MouseEnter, CaptionL.MouseEnter
+        SkinEventHandlers.MouseEnter(sender, e)
     End Sub
 
-    Private Sub SmSettings_MouseLeave(ByVal e As Object, ByVal m As EventArgs) Handles CaptionR.MouseLeave, CaptionM.MouseLeave, CaptionL.MouseLeave
-        SkinEventHandlers.MouseLeave(e, m)
+    Private Sub SmSettings_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles CaptionR.MouseLeave, CaptionM.MouseLeave, CaptionL.MouseLeave
+        SkinEventHandlers.MouseLeave(sender, e)
     End Sub
 
-    Private Sub Caption_DoubleClick(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub Caption_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 #End Region
     ''' <summary>
@@ -182,18 +182,18 @@ Public Class frmSettings
         ' The base call raises VisibleChanged for any subscriber.
         MyBase.OnVisibleChanged(e)
     End Sub
-    Private Sub wSmSettings_Capion_Context_Menu_Always_SaveD_DropDownItemClicked(e As Object, m As ToolStripItemClickedEventArgs)
+    Private Sub wSmSettings_Capion_Context_Menu_Always_SaveD_DropDownItemClicked(sender As Object, e As ToolStripItemClickedEventArgs)
         ' Item clicks in the submenu are handled by the shared skin code, not by this form.
-        SkinEventHandlers.DropDownItemClicked(e, m)
+        SkinEventHandlers.DropDownItemClicked(sender, e)
     End Sub
 
-    Private Sub CaptionContextMenu_Opening(ByVal e As Object, ByVal m As CancelEventArgs)
+    Private Sub CaptionContextMenu_Opening(ByVal sender As Object, ByVal e As CancelEventArgs)
     End Sub
 #End Region
 
 
 #Region "FormLoadClose"
-    Private Sub frmSettings_FormClosing(ByVal e As Object, ByVal m As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmSettings_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
     End Sub
 
 
@@ -251,28 +251,28 @@ Public Class frmSettings
 
     End Sub
 
-    Private Sub btnSave_Click(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub btnSave_Click(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 
-    Private Sub btnCleanDB_Click(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub btnCleanDB_Click(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 
     Private Sub LoadSettings()
     End Sub
 
-    Private Sub btnBackupDB_Click(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub btnBackupDB_Click(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 
     Private Sub CreateShortcut(ByVal e As String, ByVal m As String)
     End Sub
 
-    Private Sub txtHotKeys_KeyDown(ByVal e As Object, ByVal m As KeyEventArgs)
+    Private Sub txtHotKeys_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
     End Sub
 
-    Private Sub txtHotKeys_KeyUp(ByVal e As Object, ByVal m As KeyEventArgs)
+    Private Sub txtHotKeys_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs)
     End Sub
 
-    Private Sub btnBrowse_Click(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub btnBrowse_Click(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 
 #Region "Form Render"
