@@ -50,7 +50,6 @@ Public Class frmBackup
     Private Sub frmBackup_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown, CaptionM.MouseDown, CaptionL.MouseDown, CaptionR.MouseDown
         If Me.CAN_MOVE AndAlso e.Clicks = 1 AndAlso e.Button = MouseButtons.Left Then
             If Width * 0.95 > e.X AndAlso Width * 0.05 < e.X Then
-                Controls.Contains(CType(sender, Control))
                 ' Mouse capture is released first so that Windows can take over the drag started
                 ' by the message below.
                 Capture = False
@@ -98,7 +97,7 @@ Public Class frmBackup
                 Dim cur As Cursor = CalculateCursor(val)
                 ' The cursor is assigned only when it differs, so repeated moves do not reset it.
                 If Cursor.Current IsNot cur Then _
-            Cursor.Current = CalculateCursor(val)
+            Cursor.Current = cur
             End If
         Else
             If SideVal IsNot Nothing Then
@@ -109,7 +108,7 @@ Public Class frmBackup
                 Dim val As IntPtr = CalculateCorner(e.Location)
                 Dim cur As Cursor = CalculateCursor(val)
                 If Cursor.Current IsNot cur Then _
-                       Cursor.Current = CalculateCursor(val)
+                       Cursor.Current = cur
             End If
         End If
     End Sub
